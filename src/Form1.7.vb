@@ -1,10 +1,6 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
-    Public Board(), CalculateWinnings, dlString, hhString, maString, Name1, Name2, _
-           ldString(), luString, o1, MysteryOut, PlayerName(), PrintString, srtString, _
-           t6String(), t7String, vvString As String
-    Public assembled, FiveEight, CheckDetails, EnterAverages, HiLo, PayTournament, _
-           SeedingStyle, ThreeFour, PayDownTo, UnsavedData As String
+    Public assembled As String
 
 #Region "Tools"
     Private Sub MenuItemCalculateWinnings_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CalculateWinningsLocalStyle.Click
