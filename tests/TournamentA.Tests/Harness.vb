@@ -1,0 +1,71 @@
+' The program's forms share the current folder (MONO_IOMAP=all maps C:\darts to ./C:/darts)
+' and Visual Basic's file numbers, so the tests run one at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Starts the program's forms in a fresh data folder, reads and sets their private fields, and
+''' answers the modal dialogs that the tested jobs open.
+''' </summary>
+Public Module Harness
+    ''' <summary>
+    ''' Makes a new working folder that holds C:/darts with the shipped data files, and the c:
+    ''' link, and moves into it. Returns the path of C:/darts.
+    ''' </summary>
+    Function NewDataFolder() As String
+        Dim dir = Path.Combine(Path.GetTempPath(), "tournament-" & Guid.NewGuid().ToString("N"))
+        Dim darts = Path.Combine(dir, "C:", "darts")
+        Directory.CreateDirectory(darts)
+        For Each f In Directory.GetFiles(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "darts"))
+            File.Copy(f, Path.Combine(darts, Path.GetFileName(f)))
+        Next
+        Diagnostics.Process.Start("ln", "-s C: " & Path.Combine(dir, "c:")).WaitForExit()
+        Environment.CurrentDirectory = dir
+        Return darts
+    End Function
+
+    ''' <summary>Starts Form1 as Sub Main does, in a fresh data folder: Form1_Load runs.</summary>
+    Function StartForm1() As Form1
+        NewDataFolder()
+        Dim main As New Form1()
+        main.Show()
+        Application.DoEvents()
+        Return main
+    End Function
+
+    Private Function FindField(obj As Object, name As String) As FieldInfo
+        Return obj.GetType().GetField(name, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic)
+    End Function
+
+    Function GetField(obj As Object, name As String) As Object
+        Return FindField(obj, name).GetValue(obj)
+    End Function
+
+    Sub SetField(obj As Object, name As String, value As Object)
+        FindField(obj, name).SetValue(obj, value)
+    End Sub
+
+    ''' <summary>Calls a method of the form, private ones and event handlers included.</summary>
+    Function CallMethod(obj As Object, name As String, ParamArray args() As Object) As Object
+        Return obj.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic).Invoke(obj, args)
+    End Function
+
+    ''' <summary>
+    ''' When a form whose type name is formType opens (a modal dialog, a MessageBox), runs answer on
+    ''' it from the dialog's own message loop.
+    ''' </summary>
+    Sub WhenShown(formType As String, answer As Action(Of Form))
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick,
+            Sub()
+                For Each f As Form In Application.OpenForms
+                    If f.GetType().Name = formType AndAlso f.Visible Then
+                        timer.Stop()
+                        timer.Dispose()
+                        answer(f)
+                        Exit For
+                    End If
+                Next
+            End Sub
+        timer.Start()
+    End Sub
+End Module
