@@ -19,11 +19,11 @@ Partial Public Class Form1
             Exit Sub
         End If
 
-        ' A failed open shows the message and leaves, but files already appended stay appended. If
-        ' CheckDetails.det cannot be opened, Details.det has already gained a line. Only
+        ' A failed open shows the message and leaves, but files already written stay written. If
+        ' CheckDetails.det cannot be opened, Details.det has already been rewritten. Only
         ' IOException is caught.
         Try
-            FileOpen(1, "C:\darts\Details.det", OpenMode.Append)
+            FileOpen(1, "C:\darts\Details.det", OpenMode.Output)
         Catch ex As IOException
             MessageBox.Show(ex.Message)
             Exit Sub
@@ -37,9 +37,8 @@ Partial Public Class Form1
         '***CREATE CheckDetails.det***
 
         Try
-            ' Append adds after whatever the file already holds; nothing in this method empties it
-            ' first.
-            FileOpen(1, "C:\darts\CheckDetails.det", OpenMode.Append)
+            ' Output replaces whatever the file held, so the dialog reads this record from the top.
+            FileOpen(1, "C:\darts\CheckDetails.det", OpenMode.Output)
         Catch ex As IOException
             MessageBox.Show(ex.Message)
             Exit Sub
@@ -87,7 +86,7 @@ Partial Public Class Form1
         '**************************************
 
         Try
-            FileOpen(1, "C:\darts\CheckFreeBoards.frb", OpenMode.Append)
+            FileOpen(1, "C:\darts\CheckFreeBoards.frb", OpenMode.Output)
         Catch ex As IOException
             MessageBox.Show(ex.Message)
             Exit Sub
