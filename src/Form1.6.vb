@@ -208,11 +208,12 @@ Partial Public Class Form1
         ' This runs whether or not a file was chosen, so a cancelled load still counts as saved.
         UnsavedData = "*"
         SetNextSaveTime()
-        ' The later checks override the first. "ThreeFour" and "FiveEight" get their own text,
-        ' "Yes" leaves the label unchanged, and every other value shows no payout.
+        ' The later checks override the first. "ThreeFour", "FiveEight" and "NineSixteen" get
+        ' their own text, "Yes" leaves the label unchanged, and every other value shows no payout.
         If PayDownTo <> "Yes" Then LabelPayDownTo.Text = "No Payout on this Tournament"
         If PayDownTo = "ThreeFour" Then LabelPayDownTo.Text = "Pay Down to 3-4 Places"
         If PayDownTo = "FiveEight" Then LabelPayDownTo.Text = "Pay Down to 5-8 Places"
+        If PayDownTo = "NineSixteen" Then LabelPayDownTo.Text = "Pay Down to 9-16 Places"
     End Sub
 
     Public Sub ClearTextBoxes()

@@ -33,7 +33,11 @@ Public Module Harness
     End Function
 
     Private Function FindField(obj As Object, name As String) As FieldInfo
-        Return obj.GetType().GetField(name, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic)
+        Dim type = obj.GetType()
+        Do Until type.GetField(name, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic) IsNot Nothing
+            type = type.BaseType
+        Loop
+        Return type.GetField(name, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic)
     End Function
 
     Function GetField(obj As Object, name As String) As Object
@@ -67,5 +71,14 @@ Public Module Harness
                 Next
             End Sub
         timer.Start()
+    End Sub
+
+    ''' <summary>Answers the next open or save file dialog of Mono's own kind with a file's full path.</summary>
+    Sub WhenAskedForFile(dialog As FileDialog, fileName As String)
+        WhenShown("DialogForm",
+            Sub(f)
+                DirectCast(GetField(dialog, "fileNameComboBox"), ComboBox).Text = fileName
+                DirectCast(GetField(dialog, "openSaveButton"), Button).PerformClick()
+            End Sub)
     End Sub
 End Module
