@@ -20,6 +20,8 @@ Public Module Harness
         Next
         Diagnostics.Process.Start("ln", "-s C: " & Path.Combine(dir, "c:")).WaitForExit()
         Environment.CurrentDirectory = dir
+        Answers.Clear()
+        AnsweredForms.Clear()
         Return darts
     End Function
 
@@ -53,24 +55,39 @@ Public Module Harness
         Return obj.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic).Invoke(obj, args)
     End Function
 
+    Private ReadOnly Answers As New Queue(Of Tuple(Of String, Action(Of Form)))
+    Private ReadOnly AnsweredForms As New List(Of Form)
+
     ''' <summary>
-    ''' When a form whose type name is formType opens (a modal dialog, a MessageBox), runs answer on
-    ''' it from the dialog's own message loop.
+    ''' When a form whose type name is formType opens (a modal dialog, a MessageBox, "Form" for an
+    ''' InputBox), runs answer on it from the dialog's own message loop. Answers are given in the
+    ''' order they were asked for, each to a form not answered before.
     ''' </summary>
     Sub WhenShown(formType As String, answer As Action(Of Form))
+        Answers.Enqueue(Tuple.Create(formType, answer))
+        If Answers.Count > 1 Then Return
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick,
             Sub()
+                If Answers.Count = 0 Then timer.Dispose() : Return
                 For Each f As Form In Application.OpenForms
-                    If f.GetType().Name = formType AndAlso f.Visible Then
-                        timer.Stop()
-                        timer.Dispose()
-                        answer(f)
+                    If f.GetType().Name = Answers.Peek().Item1 AndAlso f.Visible AndAlso Not AnsweredForms.Contains(f) Then
+                        AnsweredForms.Add(f)
+                        Answers.Dequeue().Item2.Invoke(f)
                         Exit For
                     End If
                 Next
             End Sub
         timer.Start()
+    End Sub
+
+    ''' <summary>Answers the next InputBox with text, as if typed and OK pressed.</summary>
+    Sub WhenAskedForText(text As String)
+        WhenShown("Form",
+            Sub(f)
+                f.Controls.OfType(Of TextBox)().First().Text = text
+                DirectCast(f.AcceptButton, Button).PerformClick()
+            End Sub)
     End Sub
 
     ''' <summary>Answers the next open or save file dialog of Mono's own kind with a file's full path.</summary>
