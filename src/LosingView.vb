@@ -152,4 +152,10 @@ Partial Public Class LosingView
 
 	'Required by the Windows Form Designer
 	Private components As System.ComponentModel.IContainer
+
+	Public Sub New()
+		MyBase.New()
+		InitializeComponent()
+		ReDim aStr(256), Board(126), BottomWins(126), EndTime(126), MoveToLose(62), StartCheck(126), Started(126), StartTime(126), t6String(64), TopWins(126), TeamFollowing(253), TeamNumber(3)
+	End Sub
 End Class
