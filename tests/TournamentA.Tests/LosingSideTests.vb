@@ -41,15 +41,13 @@ Public Class LosingSideTests
     <Fact>
     Sub ViewLosingSideShowsTheLosersPlaysTheirMatchAndKeepsItForTheMainWindow()
         Dim main = StartSeededTournament()
-        ' Winning side match 1: Team # 1 beats Team # 8, who goes to the losing side.
+        ' Winning side matches 1 and 2: Team # 8 and Team # 4 lose and go to the losing side.
         AnswerMatch("1", True)
         CallMethod(main, "LabelMatch1_Click", main, EventArgs.Empty)
-        ' Match 2's loser, Team # 4, is put in its losing-side cell directly: a second match on the
-        ' main window reads back CheckDetails.det wrongly until issue 5 is mended.
+        AnswerMatch("2", False)
+        CallMethod(main, "LabelMatch2_Click", main, EventArgs.Empty)
         Dim aStr = CType(GetField(main, "aStr"), String())
         Dim following = CType(GetField(main, "TeamFollowing"), Integer())
-        aStr(129) = "Team # 4"
-        following(129) = 4
 
         Dim opened = "", bottomCaption = "", bottomFirst = "", advanced = "", boardShown = ""
         Dim freeBoards As New List(Of String)
