@@ -55,9 +55,8 @@ NextPrintRd:
 300:
         prStr = aStr(r1 + 1)
         If t = 1 Then
-            ' Each padding loop adds one space per pass and stops only at an exact length, so the
-            ' text before it must be shorter than the target column. Names longer than the column
-            ' are never cut short.
+            ' Each padding loop adds one space per pass and stops at the target length; the loops
+            ' after a name that can reach the column stop at or past it. Names are never cut short.
             Do
                 prStr = prStr & " "
             Loop Until Len(prStr) = 55
@@ -363,7 +362,7 @@ NextPrintRd:
 
         Do
             prStr = prStr & " "
-        Loop Until Len(prStr) = 97
+        Loop Until Len(prStr) >= 97
         prStr = prStr & ")"
         PrintLine(1, prStr)
 
@@ -550,7 +549,7 @@ NextPrintRd:
         prStr = prStr & aStr(122)
         Do
             prStr = prStr & " "
-        Loop Until Len(prStr) = 33
+        Loop Until Len(prStr) >= 33
         prStr = prStr & ")"
         If rp <> 2 Then
             prStr = prStr & "                         )"
@@ -687,7 +686,7 @@ NextPrintRd:
         prStr = prStr & aStr(124)
         Do
             prStr = prStr & " "
-        Loop Until Len(prStr) = 33
+        Loop Until Len(prStr) >= 33
         prStr = prStr & ")"
 
         PrintLine(1, prStr)
@@ -797,7 +796,7 @@ DblElim:
         prStr = prStr & aStr(y)
         Do
             prStr = prStr & " "
-        Loop Until Len(prStr) = 33
+        Loop Until Len(prStr) >= 33
         prStr = prStr & ")"
 
         PrintLine(1, prStr)

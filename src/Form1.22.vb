@@ -46,10 +46,8 @@ Partial Public Class Form1
         End If
 1715:
         prStr = " "
-        ' Each padding loop appends a space before it tests, and it stops only when the length
-        ' equals the target exactly. The string must therefore be shorter than the target when the
-        ' loop starts. A string already at or past the target never matches, and the loop does not
-        ' end.
+        ' Each padding loop appends a space before it tests. The loops after a name stop once the
+        ' length reaches the target; the others stop only at the exact target.
         Do
             prStr = prStr & " "
         Loop Until Len(prStr) = 21
@@ -105,7 +103,7 @@ Partial Public Class Form1
             prStr = prStr & aStr(r2 + 1)
             Do
                 prStr = prStr & " "
-            Loop Until Len(prStr) = 102
+            Loop Until Len(prStr) >= 102
             prStr = prStr & "("
 
 
@@ -120,12 +118,10 @@ Partial Public Class Form1
 
             PrintLine(1, prStr)
             prStr = aStr(r3 + 1)
-            ' aStr(r3 + 1) must be at most 18 characters. At 18, one appended space reaches 19. At
-            ' 19 or more, the length never equals 19 and the loop keeps running. Every name below
-            ' that is padded to the next column has the same 18-character limit.
+            ' A 19-character name gets one space, which moves its "(" one column right.
             Do
                 prStr = prStr & " "
-            Loop Until Len(prStr) = 19
+            Loop Until Len(prStr) >= 19
             prStr = prStr & "("
             Do
                 prStr = prStr & " "
@@ -179,7 +175,7 @@ Partial Public Class Form1
             prStr = aStr(r4 + 1)
             Do
                 prStr = prStr & " "
-            Loop Until Len(prStr) = 19
+            Loop Until Len(prStr) >= 19
             prStr = prStr & "("
             Do
                 prStr = prStr & " "
@@ -211,7 +207,7 @@ Partial Public Class Form1
             prStr = prStr & aStr(r2 + 3)
             Do
                 prStr = prStr & " "
-            Loop Until Len(prStr) = 60
+            Loop Until Len(prStr) >= 60
             PrintString = " "
             Do
                 PrintString = PrintString & " "
@@ -233,7 +229,7 @@ Partial Public Class Form1
             prStr = aStr(r5 + 1)
             Do
                 prStr = prStr & " "
-            Loop Until Len(prStr) = 19
+            Loop Until Len(prStr) >= 19
             prStr = prStr & "("
             Do
                 prStr = prStr & " "
@@ -241,7 +237,7 @@ Partial Public Class Form1
             prStr = prStr & "(" & aStr(r3 + 2)
             Do
                 prStr = prStr & " "
-            Loop Until Len(prStr) = 59
+            Loop Until Len(prStr) >= 59
             prStr = prStr & "(                   ("
             PrintString = " "
             Do
@@ -320,7 +316,7 @@ Partial Public Class Form1
             prStr = prStr & aStr(r2 + 5)
             Do
                 prStr = prStr & " "
-            Loop Until Len(prStr) = 80
+            Loop Until Len(prStr) >= 80
             PrintString = " "
             Do
                 PrintString = PrintString & " "
@@ -341,7 +337,7 @@ Partial Public Class Form1
             prStr = aStr(r6 + 1)
             Do
                 prStr = prStr & " "
-            Loop Until Len(prStr) = 19
+            Loop Until Len(prStr) >= 19
             prStr = prStr & "("
             Do
                 prStr = prStr & " "
@@ -349,7 +345,7 @@ Partial Public Class Form1
             prStr = prStr & aStr(r3 + 3)
             Do
                 prStr = prStr & " "
-            Loop Until Len(prStr) = 79
+            Loop Until Len(prStr) >= 79
             PrintString = " "
             Do
                 PrintString = PrintString & " "
@@ -413,7 +409,7 @@ Partial Public Class Form1
             prStr = prStr & aStr(r4 + 3)
             Do
                 prStr = prStr & " "
-            Loop Until Len(prStr) = 40
+            Loop Until Len(prStr) >= 40
             prStr = prStr & "("
             Do
                 prStr = prStr & " "
@@ -445,7 +441,7 @@ Partial Public Class Form1
             prStr = prStr & aStr(r2 + 7)
             Do
                 prStr = prStr & " "
-            Loop Until Len(prStr) = 80
+            Loop Until Len(prStr) >= 80
             PrintString = " "
             Do
                 PrintString = PrintString & " "
@@ -465,7 +461,7 @@ Partial Public Class Form1
             prStr = "(" & aStr(r5 + 2)
             Do
                 prStr = prStr & " "
-            Loop Until Len(prStr) = 20
+            Loop Until Len(prStr) >= 20
             prStr = prStr & "("
             Do
                 prStr = prStr & " "
@@ -474,7 +470,7 @@ Partial Public Class Form1
 
             Do
                 prStr = prStr & " "
-            Loop Until Len(prStr) = 60
+            Loop Until Len(prStr) >= 60
             prStr = prStr & "(                   (" & aStr(r1 + 8)
             PrintString = " "
             Do
@@ -605,7 +601,7 @@ Partial Public Class Form1
         prStr = aStr(240)
         Do
             prStr = prStr & " "
-        Loop Until Len(prStr) = 19
+        Loop Until Len(prStr) >= 19
         PrintString = " "
         Do
             PrintString = PrintString & " "
@@ -641,7 +637,7 @@ Partial Public Class Form1
         PrintString = PrintString & aStr(245)
         Do
             PrintString = PrintString & " "
-        Loop Until Len(PrintString) = 63
+        Loop Until Len(PrintString) >= 63
         PrintString = PrintString & "("
         PrintLine(1, PrintString)
         PrintString = " "
@@ -676,7 +672,7 @@ Partial Public Class Form1
         prStr = aStr(248)
         Do
             prStr = prStr & " "
-        Loop Until Len(prStr) = 19
+        Loop Until Len(prStr) >= 19
         prStr = prStr & "("
         Do
             prStr = prStr & " "
@@ -684,7 +680,7 @@ Partial Public Class Form1
         prStr = prStr & "(" & aStr(241)
         Do
             prStr = prStr & " "
-        Loop Until Len(prStr) = 59
+        Loop Until Len(prStr) >= 59
         PrintString = " "
         Do
             PrintString = PrintString & " "
@@ -774,7 +770,7 @@ Partial Public Class Form1
         prStr = prStr & aStr(242)
         Do
             prStr = prStr & " "
-        Loop Until Len(prStr) = 80
+        Loop Until Len(prStr) >= 80
         PrintString = " "
         Do
             PrintString = PrintString & " "
@@ -822,7 +818,7 @@ Partial Public Class Form1
         prStr = prStr & aStr(247)
         Do
             prStr = prStr & " "
-        Loop Until Len(prStr) = 40
+        Loop Until Len(prStr) >= 40
         prStr = prStr & "("
         PrintString = " "
         Do
@@ -873,7 +869,7 @@ Partial Public Class Form1
         prStr = "(" & aStr(249)
         Do
             prStr = prStr & " "
-        Loop Until Len(prStr) = 20
+        Loop Until Len(prStr) >= 20
         prStr = prStr & "("
         Do
             prStr = prStr & " "
@@ -881,7 +877,7 @@ Partial Public Class Form1
         prStr = prStr & "(" & aStr(243)
         Do
             prStr = prStr & " "
-        Loop Until Len(prStr) = 60
+        Loop Until Len(prStr) >= 60
         PrintString = " "
         Do
             PrintString = PrintString & " "
@@ -977,7 +973,7 @@ Partial Public Class Form1
         prStr = aStr(252)
         Do
             prStr = prStr & " "
-        Loop Until Len(prStr) = 19
+        Loop Until Len(prStr) >= 19
         PrintString = " "
         Do
             PrintString = PrintString & " "
