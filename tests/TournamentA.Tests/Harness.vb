@@ -61,19 +61,23 @@ Public Module Harness
     ''' <summary>
     ''' When a form whose type name is formType opens (a modal dialog, a MessageBox, "Form" for an
     ''' InputBox), runs answer on it from the dialog's own message loop. Answers are given in the
-    ''' order they were asked for, each to a form not answered before.
+    ''' order they were asked for, each to a form not answered since it was last shown.
     ''' </summary>
     Sub WhenShown(formType As String, answer As Action(Of Form))
-        Answers.Enqueue(Tuple.Create(formType, answer))
-        If Answers.Count > 1 Then Return
+        Dim entry = Tuple.Create(formType, answer)
+        Answers.Enqueue(entry)
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick,
             Sub()
-                If Answers.Count = 0 Then timer.Dispose() : Return
+                If Answers.Count = 0 OrElse Answers.Peek() IsNot entry Then Return
                 For Each f As Form In Application.OpenForms
-                    If f.GetType().Name = Answers.Peek().Item1 AndAlso f.Visible AndAlso Not AnsweredForms.Contains(f) Then
+                    If f.GetType().Name = formType AndAlso f.Visible AndAlso Not AnsweredForms.Contains(f) Then
+                        timer.Stop()
+                        timer.Dispose()
                         AnsweredForms.Add(f)
-                        Answers.Dequeue().Item2.Invoke(f)
+                        AddHandler f.VisibleChanged, Sub() If Not f.Visible Then AnsweredForms.Remove(f)
+                        Answers.Dequeue()
+                        answer(f)
                         Exit For
                     End If
                 Next
