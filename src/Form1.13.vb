@@ -281,6 +281,7 @@ Partial Public Class Form1
             ElseIf TeamQty >= 33 And TeamQty <= 64 Then
                 LosingSideCellNumber = (215)
             End If
+            If TeamQty = 9 Then LosingSideCellNumber = (225)
             ' These three tests are independent and only ever set ShowPayout to "Yes"; none of
             ' them clears it.
             If TeamQty <= 16 And PayDownTo <> "No" Then
@@ -378,6 +379,7 @@ Partial Public Class Form1
             ElseIf TeamQty >= 33 And TeamQty <= 64 Then
                 LosingSideCellNumber = (213)
             End If
+            If TeamQty = 9 Then LosingSideCellNumber = (232)
 
             If TeamQty <= 16 And PayDownTo <> "No" Then
                 ShowPayout = "Yes"

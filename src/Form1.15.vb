@@ -387,6 +387,7 @@ Partial Public Class Form1
             Else
                 LosingSideCellNumber = 232  '  Feed to Match 29
             End If
+            If TeamQty = 9 Then LosingSideCellNumber = 241
             ' Taken together: up to 32 entrants shows the payout for any pay-down but "No". From
             ' 33 to 64 it shows only for "FiveEight" or "NineSixteen", and above 64 these lines
             ' never set it.

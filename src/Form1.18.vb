@@ -707,17 +707,19 @@ NextPrintRd:
 DblElim:
 40:
         ' x is the slot holding the winners' side champion for this draw size, and y is the
-        ' losers' side champion at 2 * x - 2. For example, up to 16 teams gives x = 121 and y =
-        ' 240, and up to 64 gives x = 127 and y = 252.
+        ' losers' side champion, at 2 * x - 2 but for 5 and 7 teams (208) and 9 teams (245). For
+        ' example, up to 16 teams gives x = 121 and y = 240, and up to 64 gives x = 127 and y = 252.
         If TeamQty <= 4 Then
             x = 97
             y = 192
         ElseIf TeamQty <= 8 Then
             x = 113
             y = 224
+            If TeamQty = 5 Or TeamQty = 7 Then y = 208
         ElseIf TeamQty <= 16 Then
             x = 121
             y = 240
+            If TeamQty = 9 Then y = 245
         ElseIf TeamQty <= 32 Then
             x = 125
             y = 248
