@@ -5,8 +5,6 @@
 Public Class LosingSideFeedTests
     ''' <summary>Enters the match behind a Details label, the top entrant winning 2-0.</summary>
     Private Shared Sub EnterMatch(main As Form1, label As String)
-        ' CheckMatchDetails appends to its hand-over files, so each match starts in a fresh data folder.
-        NewDataFolder()
         WhenShown("CheckMatchDetails",
             Sub(f)
                 Dim details = CType(f, CheckMatchDetails)

@@ -1,7 +1,7 @@
 Public Class LosingSideTests
     ''' <summary>
-    ''' Eight 2/Man teams seeded into a double elimination tournament. The seed files are not
-    ''' shipped yet, so the teams are put into the bracket slots as Fixed Seeding puts them.
+    ''' Eight 2/Man teams seeded into a double elimination tournament, put into the bracket slots
+    ''' as Fixed Seeding puts them.
     ''' </summary>
     Private Function StartSeededTournament() As Form1
         Dim main = StartForm1()
