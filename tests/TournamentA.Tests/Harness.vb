@@ -102,4 +102,19 @@ Public Module Harness
                 DirectCast(GetField(dialog, "openSaveButton"), Button).PerformClick()
             End Sub)
     End Sub
+
+    ''' <summary>
+    ''' Answers the next CheckMatchDetails as the user does: the board, the games each side won,
+    ''' then EXIT.
+    ''' </summary>
+    Sub WhenMatchDetailsShown(board As String, topWins As String, bottomWins As String)
+        WhenShown("CheckMatchDetails",
+            Sub(f)
+                Dim details = DirectCast(f, CheckMatchDetails)
+                details.TextBoxBoard.Text = board
+                details.TextBoxWins1.Text = topWins
+                details.TextBoxWins2.Text = bottomWins
+                details.ButtonExit.PerformClick()
+            End Sub)
+    End Sub
 End Module

@@ -3,17 +3,6 @@
 ''' own cells differ from the rest: 9 teams from ViewFinal, and the printed grand final for 7 and 9.
 ''' </summary>
 Public Class LosingSideFeedTests
-    ''' <summary>Enters the match behind a Details label, the top entrant winning 2-0.</summary>
-    Private Shared Sub EnterMatch(main As Form1, label As String)
-        WhenShown("CheckMatchDetails",
-            Sub(f)
-                Dim details = CType(f, CheckMatchDetails)
-                details.TextBoxWins1.Text = "2"
-                details.ButtonExit.PerformClick()
-            End Sub)
-        CallMethod(main, label & "_Click", Nothing, EventArgs.Empty)
-    End Sub
-
     ''' <summary>Prints the winning side, cancelling the print dialog, and returns its grand final.</summary>
     Private Shared Function PrintedGrandFinal(main As Form1) As String
         WhenShown("DialogForm", Sub(f) CType(f.CancelButton, Button).PerformClick())
@@ -35,9 +24,12 @@ Public Class LosingSideFeedTests
         main.ViewFinal()
 
         ' Nine's losing side plays 224/225 into 233, 232/233 into 240 and 240/241 into 245.
-        EnterMatch(main, "LabelMatch1")
-        EnterMatch(main, "LabelMatch2")
-        EnterMatch(main, "LabelMatch9")
+        WhenMatchDetailsShown("1", "2", "")
+        CallMethod(main, "LabelMatch1_Click", Nothing, EventArgs.Empty)
+        WhenMatchDetailsShown("1", "2", "")
+        CallMethod(main, "LabelMatch2_Click", Nothing, EventArgs.Empty)
+        WhenMatchDetailsShown("1", "2", "")
+        CallMethod(main, "LabelMatch9_Click", Nothing, EventArgs.Empty)
         Assert.Equal({"North", "East", "North"}, {aStr(113), aStr(114), aStr(121)})
         Assert.Equal({"South", "West", "East"}, {aStr(225), aStr(232), aStr(241)})
 

@@ -27,24 +27,13 @@ Public Class LosingSideTests
         Return main
     End Function
 
-    ''' <summary>Answers CheckMatchDetails with a board and two games won by the given side.</summary>
-    Private Sub AnswerMatch(board As String, topWins As Boolean)
-        WhenShown("CheckMatchDetails",
-            Sub(f)
-                Dim details = CType(f, CheckMatchDetails)
-                details.TextBoxBoard.Text = board
-                If topWins Then details.TextBoxWins1.Text = "2" Else details.TextBoxWins2.Text = "2"
-                details.ButtonExit.PerformClick()
-            End Sub)
-    End Sub
-
     <Fact>
     Sub ViewLosingSideShowsTheLosersPlaysTheirMatchAndKeepsItForTheMainWindow()
         Dim main = StartSeededTournament()
         ' Winning side matches 1 and 2: Team # 8 and Team # 4 lose and go to the losing side.
-        AnswerMatch("1", True)
+        WhenMatchDetailsShown("1", "2", "")
         CallMethod(main, "LabelMatch1_Click", main, EventArgs.Empty)
-        AnswerMatch("2", False)
+        WhenMatchDetailsShown("2", "", "2")
         CallMethod(main, "LabelMatch2_Click", main, EventArgs.Empty)
         Dim aStr = CType(GetField(main, "aStr"), String())
         Dim following = CType(GetField(main, "TeamFollowing"), Integer())
@@ -60,7 +49,7 @@ Public Class LosingSideTests
                 bottomFirst = lv.Label1.Text
                 CallMethod(lv, "LabelView1_Click", lv, EventArgs.Empty)
                 ' Losing side game 64: Team # 4 beats Team # 8 on board 3 and moves to game 80.
-                AnswerMatch("3", False)
+                WhenMatchDetailsShown("3", "", "2")
                 CallMethod(lv, "LabelMatch1_Click", lv, EventArgs.Empty)
                 advanced = lv.Label17.Text
                 boardShown = lv.LabelBoard16.Text
