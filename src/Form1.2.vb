@@ -31,7 +31,7 @@ Partial Public Class Form1
 	Dim StartCheck(126) As String
 	Dim Started(126) As String
 	Dim StartTime(126) As String
-	Dim t6String(64) As String
+	Dim t6String(65) As String
 	Dim TopWins(126) As String
 	Dim TeamFollowing(253) As Integer
 	Dim TeamNumber(3) As Integer
