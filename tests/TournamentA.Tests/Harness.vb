@@ -34,21 +34,16 @@ Public Module Harness
         Return main
     End Function
 
-    Private Function FindField(obj As Object, name As String) As FieldInfo
+    ''' <summary>Reads a field of the object, private ones and those of its base classes included.</summary>
+    Function GetField(obj As Object, name As String) As Object
         Dim type = obj.GetType()
-        Do Until type.GetField(name, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic) IsNot Nothing
+        Dim field As FieldInfo = Nothing
+        Do While field Is Nothing
+            field = type.GetField(name, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic)
             type = type.BaseType
         Loop
-        Return type.GetField(name, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic)
+        Return field.GetValue(obj)
     End Function
-
-    Function GetField(obj As Object, name As String) As Object
-        Return FindField(obj, name).GetValue(obj)
-    End Function
-
-    Sub SetField(obj As Object, name As String, value As Object)
-        FindField(obj, name).SetValue(obj, value)
-    End Sub
 
     ''' <summary>Calls a method of the form, private ones and event handlers included.</summary>
     Function CallMethod(obj As Object, name As String, ParamArray args() As Object) As Object
@@ -117,4 +112,16 @@ Public Module Harness
                 details.ButtonExit.PerformClick()
             End Sub)
     End Sub
+
+    ''' <summary>Answers the next print dialog with Cancel.</summary>
+    Sub WhenAskedToPrintCancel()
+        WhenShown("DialogForm", Sub(dialog) DirectCast(dialog.CancelButton, Button).PerformClick())
+    End Sub
+
+    ''' <summary>Calls a Form1 print handler, answers its print dialog with Cancel, returns the page.</summary>
+    Function PrintCancelled(main As Form1, handler As String) As String()
+        WhenAskedToPrintCancel()
+        CallMethod(main, handler, Nothing, EventArgs.Empty)
+        Return File.ReadAllLines(Path.Combine("C:", "darts", "PrintPlayers.tmt"))
+    End Function
 End Module

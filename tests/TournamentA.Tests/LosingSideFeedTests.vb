@@ -5,9 +5,7 @@
 Public Class LosingSideFeedTests
     ''' <summary>Prints the winning side, cancelling the print dialog, and returns its grand final.</summary>
     Private Shared Function PrintedGrandFinal(main As Form1) As String
-        WhenShown("DialogForm", Sub(f) CType(f.CancelButton, Button).PerformClick())
-        CallMethod(main, "MenuItemPrintWinningSide_Click", Nothing, EventArgs.Empty)
-        Dim printed = File.ReadAllText(Path.Combine("C:", "darts", "PrintPlayers.tmt"))
+        Dim printed = String.Join(vbLf, PrintCancelled(main, "MenuItemPrintWinningSide_Click"))
         Return printed.Substring(printed.IndexOf("GRAND PLAYOFF"))
     End Function
 

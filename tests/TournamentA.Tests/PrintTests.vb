@@ -36,13 +36,6 @@ Public Class PrintTests
         If failure IsNot Nothing Then Throw failure
     End Sub
 
-    ''' <summary>Calls a Form1 print handler, answers its print dialog with Cancel, returns the page.</summary>
-    Private Shared Function PrintCancelled(main As Form1, handler As String) As String()
-        WhenShown("DialogForm", Sub(dialog) CType(dialog.CancelButton, Button).PerformClick())
-        CallMethod(main, handler, Nothing, EventArgs.Empty)
-        Return File.ReadAllLines(Path.Combine("C:", "darts", "PrintPlayers.tmt"))
-    End Function
-
     <Fact>
     Sub PlayerListsPrintNumberedNamesAlphabeticallyAndHighToLow()
         Dim alphabetical As String() = Nothing, hiLo As String() = Nothing
@@ -143,7 +136,7 @@ Public Class PrintTests
                 WhenShown("CheckMatchDetails",
                     Sub(sheet)
                         Dim details = CType(sheet, CheckMatchDetails)
-                        WhenShown("DialogForm", Sub(dialog) CType(dialog.CancelButton, Button).PerformClick())
+                        WhenAskedToPrintCancel()
                         details.ButtonPrint.PerformClick()
                         details.ButtonExit.PerformClick()
                     End Sub)

@@ -7,12 +7,9 @@ Public Class SeedFilesTests
     ''' OK, keeping its default, and each MessageBox with OK, or No to saving.
     ''' </summary>
     Private Shared Sub AnswerInTurn(ParamArray formTypes() As String)
-        If formTypes.Length = 0 Then Exit Sub
-        WhenShown(formTypes(0),
-            Sub(f)
-                AnswerInTurn(formTypes.Skip(1).ToArray())
-                f.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK" Or b.Text = "No").PerformClick()
-            End Sub)
+        For Each formType In formTypes
+            WhenShown(formType, Sub(f) f.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK" Or b.Text = "No").PerformClick())
+        Next
     End Sub
 
     <Fact>
