@@ -483,7 +483,7 @@ Partial Public Class Form1
             so(bb) = Val(o1)
         End If
     End Sub
-    Public Sub AddTeamNumbers()
+    Public Sub AddTeamNumbers(Optional numbered As Boolean = False)
         If TeamQty > 1 Then
             If EnterAverages <> "No" Then
                 If MessageBox.Show("You've completed the Team List." & vbLf & "Do you want to sort the teams by Team Average?", "Do you want to Sort the Teams?", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1) = DialogResult.Yes Then
@@ -493,9 +493,12 @@ Partial Public Class Form1
                 End If
                 ' Sorting happens before numbering, so team numbers follow the sorted order.
                 If srtString = "y" Then SortTeamHiLo()
-                ' When assembled is "Yes" the numbering is not added again.
-                If assembled <> "Yes" Then
+                ' Teams that already carry a number (a manual list, or any list after a delete)
+                ' are numbered again only after a sort, their old 6-character number stripped first.
+                numbered = numbered Or assembled = "Yes"
+                If Not numbered Or srtString = "y" Then
                     For t = 1 To TeamQty Step 1
+                        If numbered Then t6String(t) = t6String(t).Substring(6)
                         PrintString = Str(t)
                         Do
                             PrintString = PrintString & " "

@@ -225,7 +225,6 @@ GetNumber:
                 be = t + 1
                 t6String(t) = t6String(be)
                 TeamAverage(t) = TeamAverage(be)
-                so(t) = so(be)
             Next
 
             TeamQty = TeamQty - 1
@@ -234,11 +233,11 @@ GetNumber:
 
             ' This is Substring(6), so every name must be at least 6 characters long or it throws.
             For t = 1 To TeamQty
-                '   Now we remove the team numbers from the team names
-                t6String(t) = t6String(t).Substring(t6String(t).Length - (Len(t6String(t)) - 6))
+                '   Now each team's old number is replaced by its place in the list
+                t6String(t) = LTrim(Str(t)).PadRight(6) & t6String(t).Substring(t6String(t).Length - (Len(t6String(t)) - 6))
             Next
 
-            AddTeamNumbers()
+            AddTeamNumbers(True)
 
 
             ViewTeams()
