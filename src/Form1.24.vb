@@ -312,6 +312,15 @@ Partial Public Class Form1
 
             ' bb keeps the chosen position while t is reused as the loop counter.
             bb = t
+            ' The new comment is asked for first, so an empty answer leaves the comments as they were.
+            t1 = "This will be Comment #" & Str(bb) & vbLf & vbLf & "Please Enter New Comment"
+            s = "Enter New Comment"
+            answer = InputBox(t1, s, bb, 300, 140)
+            If answer = "" Then
+                Exit Sub
+            Else
+                o1 = answer
+            End If
             cm = cm + 1
             ReDim Preserve cmString(cm)
             bd = cm - 1
@@ -322,15 +331,7 @@ Partial Public Class Form1
                 be = t + 1
                 cmString(be) = cmString(t)
             Next t
-            t1 = "This will be Comment #" & Str(bb) & vbLf & vbLf & "Please Enter New Comment"
-            s = "Enter New Comment"
-            answer = InputBox(t1, s, bb, 300, 140)
-            If answer = "" Then
-                Exit Sub
-            Else
-                o1 = answer
-                cmString(bb) = o1
-            End If
+            cmString(bb) = o1
             ListBoxComments.Items.Clear()
             For t = 1 To cm Step 1
                 ListBoxComments.Items.Add(cmString(t))

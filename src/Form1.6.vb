@@ -328,7 +328,6 @@ Partial Public Class Form1
         LabelTournamentName.Text = TournamentName
         LabelTeamStyle.Text = "Team Style"
         LabelSeedingStyle.Text = "Seeding Style"
-        ListBoxComments.Items.Clear()
         ListBox1.Items.Clear()
         UnsavedData = "*"
     End Sub
@@ -472,15 +471,14 @@ Partial Public Class Form1
             fi.WriteLine(TeamQtyRemaining)
             fi.Close()
             fi = Nothing
+            ' Only a written file counts as saved; a cancelled save dialog changes nothing.
+            UnsavedData = "*"
+            Dim myDateTime1 As DateTime
+            myDateTime1 = TimeOfDay
+            LastSave = myDateTime1.ToShortTimeString
+            LabelLastSave.Text = "Last Save" & vbLf & LastSave
+            SetNextSaveTime()
         End If
-        ' This runs even if the save dialog was cancelled, so the data then counts as saved
-        ' without any file being written.
-        UnsavedData = "*"
-        Dim myDateTime1 As DateTime
-        myDateTime1 = TimeOfDay
-        LastSave = myDateTime1.ToShortTimeString
-        LabelLastSave.Text = "Last Save" & vbLf & LastSave
-        SetNextSaveTime()
     End Sub
 
     Private Sub MenuItemDeleteTournament_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemDeleteTournament.Click

@@ -1,0 +1,30 @@
+''' <summary>The Comments menu and the comments list box beside the bracket.</summary>
+Public Class CommentsTests
+    <Fact>
+    Sub BuildingTeamsKeepsTheShownCommentsAndAnEmptyInsertChangesNothing()
+        Dim main = StartForm1()
+        WhenAskedForText("Boards 1-3 reserved")
+        main.MenuItemAddNewComment.PerformClick()
+        WhenAskedForText("Bar closes at 1")
+        main.MenuItemAddNewComment.PerformClick()
+        Dim players = DirectCast(GetField(main, "PlayerName"), String())
+        players(1) = "Ann" : players(2) = "Bob" : players(3) = "Cy" : players(4) = "Di"
+        main.s1 = 4
+        WhenShown("MessageBoxForm", Sub(f) f.DialogResult = DialogResult.No) ' double elimination
+        WhenShown("MessageBoxForm", Sub(f) f.DialogResult = DialogResult.No) ' sort
+        main.MenuItemPick2ManLuck.PerformClick()
+        Dim comments = {"Comments", "Boards 1-3 reserved", "Bar closes at 1"}
+        Assert.Equal(comments, main.ListBoxComments.Items.Cast(Of String)())
+
+        WhenShown("MessageBoxForm", Sub(f) f.DialogResult = DialogResult.OK)
+        main.MenuItemInsertComment.PerformClick()
+        WhenShown("MessageBoxForm", Sub(f) f.DialogResult = DialogResult.Yes)
+        WhenAskedForText("")
+        main.ListBoxComments.SelectedIndex = 1
+
+        Assert.Equal(3, main.cm)
+        Assert.Equal(comments, DirectCast(GetField(main, "cmString"), String()).Skip(1).Take(3))
+        Assert.Equal(comments, main.ListBoxComments.Items.Cast(Of String)())
+        main.Close()
+    End Sub
+End Class
