@@ -206,6 +206,7 @@ Partial Public Class Form1
         LabelEstimated.Text = "Estimated time to play" + vbLf + "this " + MatchFormat + vbLf + GameFormat + vbLf + "Tournament is"
 
         If TeamQty = 2 Then
+            TimeToPlay = String.Format("{0:n1}", CDbl(OneMatch) / 60)
             LabelEstimatedTime.Text = "1 Round:" + vbLf + TimeToPlay + " Hours"
             Return
         End If

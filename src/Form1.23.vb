@@ -300,7 +300,7 @@ Partial Public Class Form1
         Test2 = s1 / 3
         If Test2 > Test1 Then
             MessageBox.Show("I cannot pick this Tournament" & Chr(10) & _
-           "The List is not Even.", "There are " & Bx4Mn.ToString("n") & " Teams")
+           "The List is not Even.", "There are " & Bx3Mn.ToString("n") & " Teams")
             Exit Sub
             '*******************************************************************************
         ElseIf s1 > 192 Then

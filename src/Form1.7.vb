@@ -360,7 +360,7 @@ Partial Public Class Form1
                 Do
                     PrintString = PrintString & " "
                 Loop Until Len(PrintString) = 7
-                If EnterAverages <> "No" Then
+                If EnterAverages <> "Yes" Then
                     PrintString = PrintString & PlayerName(t)
                 Else
                     PrintString = PrintString & PlayerName(t) & " - " & Str(so(t))

@@ -2231,7 +2231,7 @@ AddBlankLine:
         TextBoxEmail.Text = ""
         TextBoxAverage.Text = ""
         TextBoxAddress.Focus()
-        ListBox2.Items.Add("Enter the Address in the Email Address box")
+        ListBox2.Items.Add("Enter the Address in the Address box")
         ListBox2.Items.Add("then click the Enter Button or just press ENTER")
         TheEnterButton = "SearchStreetAddress2"
 

@@ -19,4 +19,15 @@ Public Class TournamentLengthTests
         Assert.Equal("4 Rounds:" & vbLf & "4.3 Hours", shown)
         main.Close()
     End Sub
+
+    <Fact>
+    Sub TheMainWindowEstimatesTwoTeamsAsOneMatch()
+        Dim main = StartForm1()
+        main.TeamQty = 2
+        CallMethod(main, "EstimatedTime")
+
+        ' Best 2 out of 3 of 501, Cricket and 501 at 13 minutes a game: 39 minutes.
+        Assert.Equal("1 Round:" & vbLf & "0.7 Hours", main.LabelEstimatedTime.Text)
+        main.Close()
+    End Sub
 End Class
