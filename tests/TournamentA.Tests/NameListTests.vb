@@ -1,0 +1,50 @@
+Public Class NameListTests
+    <Fact>
+    Sub ANameAddedAndSavedIsFoundBySearchAndWrittenToItsLettersTextFile()
+        Dim main = StartForm1()
+        Dim count = "", found = ""
+        WhenShown("NameAddressData",
+            Sub(f)
+                Dim list = DirectCast(f, NameAddressData)
+                ' The placeholder name "*" + "Xx Company Name Here" is too long to save yet.
+                WhenShown("MessageBoxForm", Sub(m) m.DialogResult = DialogResult.OK)
+                list.MenuAddAName.PerformClick()
+                count = list.LabelNameCount.Text & "|" & list.LabelRecordNumber.Text
+                list.TextBoxFirstName.Text = "Ann"
+                list.TextBoxLastName.Text = "Baker"
+                list.TextBoxAddress.Text = "12 Oak St"
+                list.TextBoxCity.Text = "Troy"
+                list.TextBoxState.Text = "NY"
+                list.TextBoxZip.Text = "12180"
+                list.TextBoxPhone.Text = "555-1234"
+                list.TextBoxAverage.Text = "55"
+                ' "We're saving record # 1": Yes, then "This name has been saved.": OK.
+                WhenShown("MessageBoxForm", Sub(m) m.DialogResult = DialogResult.Yes)
+                WhenShown("MessageBoxForm", Sub(m) m.DialogResult = DialogResult.OK)
+                list.MenuSaveName.PerformClick()
+
+                list.MenuItemSearchForAName.PerformClick()
+                list.TextBoxFirstName.Text = "ann"
+                list.TextBoxLastName.Text = "BAKER"
+                ' "Here is a match": Cancel stops the search with the name on view.
+                WhenShown("MessageBoxForm", Sub(m) m.DialogResult = DialogResult.Cancel)
+                list.ButtonEnter.PerformClick()
+                found = String.Join("|", list.LabelFullName.Text, list.TextBoxAddress.Text, list.TextBoxCity.Text,
+                                    list.TextBoxPhone.Text, list.TextBoxAverage.Text, list.LabelRecordNumber.Text)
+
+                WhenShown("MessageBoxForm", Sub(m) m.DialogResult = DialogResult.OK)
+                list.MenuConvertNameList.PerformClick()
+                list.ButtonExit.PerformClick()
+            End Sub)
+        main.MenuMainNameList.PerformClick()
+
+        Assert.Equal("1 Names in the Main List|This is Record Number 1", count)
+        Assert.Equal("Ann Baker|12 Oak St|Troy|555-1234|55|This is Record Number 1", found)
+        Assert.Equal({" 1    Ann Baker".PadRight(43), "      12 Oak St", "      Troy", "      NY 12180",
+                      "      h555-1234", "      Average 55", ""},
+                     File.ReadAllLines(Path.Combine("C:", "darts", "Names b.txt")))
+        Assert.Equal("", File.ReadAllText(Path.Combine("C:", "darts", "Names a.txt")))
+        Assert.Equal(1, main.NameCount)
+        main.Close()
+    End Sub
+End Class
