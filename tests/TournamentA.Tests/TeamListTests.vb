@@ -19,4 +19,80 @@ Public Class TeamListTests
         Assert.Equal("63    Team 64", teams(63))
         main.Close()
     End Sub
+
+    ''' <summary>Six typed players with their averages, in no particular order.</summary>
+    Private Shared ReadOnly Players As String() = {"Cy", "Flo", "Al", "Ed", "Bea", "Di"}
+    Private Shared ReadOnly Averages As Single() = {60, 90, 40, 80, 50, 70}
+
+    Private Shared Function AverageOf(player As String) As Single
+        Return Averages(Array.IndexOf(Players, player))
+    End Function
+
+    Private Shared Function StartWithSixPlayers() As Form1
+        Dim main = StartForm1()
+        Dim names = CType(GetField(main, "PlayerName"), String())
+        Dim so = CType(GetField(main, "so"), Single())
+        For p = 1 To 6
+            names(p) = Players(p - 1) : so(p) = Averages(p - 1)
+        Next
+        main.s1 = 6
+        main.srtString = "y"
+        main.EnterAverages = "Yes"
+        Return main
+    End Function
+
+    <Fact>
+    Sub Pick2ManLuckOfTheDrawPutsEveryPlayerInOneTeamWithTheMeanAverage()
+        Dim main = StartWithSixPlayers()
+        WhenShown("MessageBoxForm", Sub(f) f.DialogResult = DialogResult.Yes) ' Double Elimination?
+        WhenShown("MessageBoxForm", Sub(f) f.DialogResult = DialogResult.Yes) ' Sort the teams?
+        main.MenuItemPick2ManLuck.PerformClick()
+
+        Dim lines = main.ListBox1.Items.Cast(Of String)().ToList()
+        Assert.Equal({"Luck of the Draw Teams with their Team 01 Average", ""}, lines.Take(2))
+        Assert.Equal(5, lines.Count)
+        Dim drawn As New List(Of String)
+        For Each line In lines.Skip(2)
+            ' "<team number> <first>/<second>  <team average>"; the number and order are left out.
+            Dim team = Text.RegularExpressions.Regex.Match(line, "^\d+ +(\S+)/(\S+)  (\S+)$")
+            Assert.True(team.Success, line)
+            Dim first = team.Groups(1).Value, second = team.Groups(2).Value
+            drawn.Add(first) : drawn.Add(second)
+            Assert.Equal(String.Format("{0:n2}", (AverageOf(first) + AverageOf(second)) / 2), team.Groups(3).Value)
+        Next
+        Assert.Equal(Players.OrderBy(Function(n) n), drawn.OrderBy(Function(n) n))
+        Assert.Equal(" 3   2/Man Luck of the Draw Teams", main.LabelTeamStyle.Text)
+        Assert.Equal("Double Elimination", main.LabelEliminationStyle.Text)
+        main.Close()
+    End Sub
+
+    <Fact>
+    Sub Match2ManHiLoPairsTheBestWithTheWorst()
+        Dim main = StartWithSixPlayers()
+        WhenShown("MessageBoxForm", Sub(f) f.DialogResult = DialogResult.Yes) ' Double Elimination?
+        main.MenuItemMatch2ManHiLo.PerformClick()
+
+        ' Averages high to low: Flo 90, Ed 80, Di 70, Cy 60, Bea 50, Al 40.
+        Assert.Equal({"1     Flo/Al", "2     Ed/Bea", "3     Di/Cy", "", "This is truly a match made in heaven"},
+                     main.ListBox1.Items.Cast(Of String)())
+        Assert.Equal(" 3   2/Man Hi/Lo Teams", main.LabelTeamStyle.Text)
+        Assert.Equal("Double Elimination", main.LabelEliminationStyle.Text)
+        main.Close()
+    End Sub
+
+    <Fact>
+    Sub SetUpAsSinglesMakesEachPlayerAnEntryHighToLow()
+        Dim main = StartWithSixPlayers()
+        main.maString = "2/Man Hi/Lo"
+        main.TeamQty = 3
+        WhenShown("MessageBoxForm", Sub(f) f.DialogResult = DialogResult.Yes) ' Double Elimination?
+        main.MenuItemConvertToSingles.PerformClick()
+
+        Assert.Equal({"1     Flo", "2     Ed", "3     Di", "4     Cy", "5     Bea", "6     Al"},
+                     main.ListBox1.Items.Cast(Of String)())
+        Assert.Equal(6, main.TeamQty)
+        Assert.Equal(" 6   Singles Teams", main.LabelTeamStyle.Text)
+        Assert.Equal("Double Elimination", main.LabelEliminationStyle.Text)
+        main.Close()
+    End Sub
 End Class
