@@ -10,15 +10,15 @@ Public Class CommentsTests
         Dim players = DirectCast(GetField(main, "PlayerName"), String())
         players(1) = "Ann" : players(2) = "Bob" : players(3) = "Cy" : players(4) = "Di"
         main.s1 = 4
-        WhenShown("MessageBoxForm", Sub(f) f.DialogResult = DialogResult.No) ' double elimination
-        WhenShown("MessageBoxForm", Sub(f) f.DialogResult = DialogResult.No) ' sort
+        WhenAsked(DialogResult.No) ' double elimination
+        WhenAsked(DialogResult.No) ' sort
         main.MenuItemPick2ManLuck.PerformClick()
         Dim comments = {"Comments", "Boards 1-3 reserved", "Bar closes at 1"}
         Assert.Equal(comments, main.ListBoxComments.Items.Cast(Of String)())
 
-        WhenShown("MessageBoxForm", Sub(f) f.DialogResult = DialogResult.OK)
+        WhenAsked(DialogResult.OK)
         main.MenuItemInsertComment.PerformClick()
-        WhenShown("MessageBoxForm", Sub(f) f.DialogResult = DialogResult.Yes)
+        WhenAsked(DialogResult.Yes)
         WhenAskedForText("")
         main.ListBoxComments.SelectedIndex = 1
 

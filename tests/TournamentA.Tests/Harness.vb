@@ -80,6 +80,15 @@ Public Module Harness
         timer.Start()
     End Sub
 
+    ''' <summary>Answers the next MessageBox with answer, adding its caption to captions where given.</summary>
+    Sub WhenAsked(answer As DialogResult, Optional captions As List(Of String) = Nothing)
+        WhenShown("MessageBoxForm",
+            Sub(f)
+                If captions IsNot Nothing Then captions.Add(f.Text)
+                f.DialogResult = answer
+            End Sub)
+    End Sub
+
     ''' <summary>Answers the next InputBox with text, as if typed and OK pressed.</summary>
     Sub WhenAskedForText(text As String)
         WhenShown("Form",

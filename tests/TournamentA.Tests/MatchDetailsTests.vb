@@ -66,7 +66,7 @@ Public Class MatchDetailsTests
         ' The fifteen minutes to the next save have passed.
         main.TimeCheck = "12:00 AM"
 
-        WhenShown("MessageBoxForm", Sub(f) f.DialogResult = DialogResult.OK)
+        WhenAsked(DialogResult.OK)
         main.ButtonCheckMatch.PerformClick()
 
         ' Date, comment count, player count, team size, team style, team count, elimination style,

@@ -7,7 +7,7 @@ Public Class NameListTests
             Sub(f)
                 Dim list = DirectCast(f, NameAddressData)
                 ' The placeholder name "*" + "Xx Company Name Here" is too long to save yet.
-                WhenShown("MessageBoxForm", Sub(m) m.DialogResult = DialogResult.OK)
+                WhenAsked(DialogResult.OK)
                 list.MenuAddAName.PerformClick()
                 count = list.LabelNameCount.Text & "|" & list.LabelRecordNumber.Text
                 list.TextBoxFirstName.Text = "Ann"
@@ -19,20 +19,20 @@ Public Class NameListTests
                 list.TextBoxPhone.Text = "555-1234"
                 list.TextBoxAverage.Text = "55"
                 ' "We're saving record # 1": Yes, then "This name has been saved.": OK.
-                WhenShown("MessageBoxForm", Sub(m) m.DialogResult = DialogResult.Yes)
-                WhenShown("MessageBoxForm", Sub(m) m.DialogResult = DialogResult.OK)
+                WhenAsked(DialogResult.Yes)
+                WhenAsked(DialogResult.OK)
                 list.MenuSaveName.PerformClick()
 
                 list.MenuItemSearchForAName.PerformClick()
                 list.TextBoxFirstName.Text = "ann"
                 list.TextBoxLastName.Text = "BAKER"
                 ' "Here is a match": Cancel stops the search with the name on view.
-                WhenShown("MessageBoxForm", Sub(m) m.DialogResult = DialogResult.Cancel)
+                WhenAsked(DialogResult.Cancel)
                 list.ButtonEnter.PerformClick()
                 found = String.Join("|", list.LabelFullName.Text, list.TextBoxAddress.Text, list.TextBoxCity.Text,
                                     list.TextBoxPhone.Text, list.TextBoxAverage.Text, list.LabelRecordNumber.Text)
 
-                WhenShown("MessageBoxForm", Sub(m) m.DialogResult = DialogResult.OK)
+                WhenAsked(DialogResult.OK)
                 list.MenuConvertNameList.PerformClick()
                 list.ButtonExit.PerformClick()
             End Sub)

@@ -19,7 +19,7 @@ Public Class PayoutTests
         CallMethod(main, "SaveCurrentTournament")
         Assert.True(File.Exists(saved))
 
-        WhenShown("MessageBoxForm", Sub(f) f.DialogResult = DialogResult.Yes)
+        WhenAsked(DialogResult.Yes)
         WhenAskedForFile(main.OpenFileDialog1, saved)
         main.LoadTournament()
 
@@ -43,18 +43,14 @@ Public Class PayoutTests
         main.s1 = 38
         main.TeamQty = 19
         ' Add to Pot adds what is entered to what is there: 30, then -10, leaves 20.
-        WhenShown("MessageBoxForm", Sub(f) f.DialogResult = DialogResult.Yes)
+        WhenAsked(DialogResult.Yes)
         WhenAskedForText("30")
         main.MenuItemAddToPot.PerformClick()
-        Dim potCaption = ""
-        WhenShown("MessageBoxForm",
-            Sub(f)
-                potCaption = f.Text
-                f.DialogResult = DialogResult.Yes
-            End Sub)
+        Dim potCaption As New List(Of String)
+        WhenAsked(DialogResult.Yes, potCaption)
         WhenAskedForText("-10")
         main.MenuItemAddToPot.PerformClick()
-        Assert.Equal("Do you want to change the $30.00", potCaption)
+        Assert.Equal({"Do you want to change the $30.00"}, potCaption)
 
         Dim local As String() = Nothing, ado As String() = Nothing
         WhenShown("PayOut",

@@ -30,13 +30,13 @@ Public Class PlayerListTests
             Sub(f)
                 Dim nameData = CType(f, NameAddressData)
                 ' The placeholder "*" "Xx Company Name Here" is longer than 18 characters.
-                WhenShown("MessageBoxForm", Sub(box) box.DialogResult = DialogResult.OK)
+                WhenAsked(DialogResult.OK)
                 nameData.MenuAddAName.PerformClick()
                 nameData.TextBoxFirstName.Text = "Ann"
                 nameData.TextBoxLastName.Text = "Lee"
                 nameData.TextBoxAverage.Text = "62"
-                WhenShown("MessageBoxForm", Sub(box) box.DialogResult = DialogResult.Yes)
-                WhenShown("MessageBoxForm", Sub(box) box.DialogResult = DialogResult.OK)
+                WhenAsked(DialogResult.Yes)
+                WhenAsked(DialogResult.OK)
                 nameData.MenuSaveName.PerformClick()
                 nameData.ButtonExit.PerformClick()
             End Sub)
@@ -48,17 +48,13 @@ Public Class PlayerListTests
         WhenAskedForText("Bob Ray")
         WhenAskedForText("")
         WhenAskedForText("1")
-        Dim refusal = ""
+        Dim refusal As New List(Of String)
         WhenAskedForText("2")
-        WhenShown("MessageBoxForm",
-            Sub(box)
-                refusal = box.Text
-                box.DialogResult = DialogResult.OK
-            End Sub)
+        WhenAsked(DialogResult.OK, refusal)
         WhenAskedForTextCancel()
         main.MenuItemStartNewList.PerformClick()
 
-        Assert.Equal("Highest number is  1", refusal)
+        Assert.Equal({"Highest number is  1"}, refusal)
         Assert.Equal({" 1     Zoe Hart -  55", " 2     Bob Ray -  40", " 3     Ann Lee -  62"},
                      main.ListBox1.Items.Cast(Of String)())
         Assert.Equal(" 3", main.LabelPlayerQuantity.Text)
@@ -69,17 +65,13 @@ Public Class PlayerListTests
     Sub ChangeAPlayersAverageByAlphabeticalNumberShowsTheListHighToLow()
         Dim main = StartWithThreePlayers()
         ' Alphabetically Amy, Mary Lou, Zed: number 3 is Zed.
-        Dim confirmed = ""
+        Dim confirmed As New List(Of String)
         WhenAskedForText("3")
-        WhenShown("MessageBoxForm",
-            Sub(box)
-                confirmed = box.Text
-                box.DialogResult = DialogResult.Yes
-            End Sub)
+        WhenAsked(DialogResult.Yes, confirmed)
         WhenAskedForText("70")
         main.MenuItemChange01Average.PerformClick()
 
-        Assert.Equal("Is Zed  50  the correct Name?", confirmed)
+        Assert.Equal({"Is Zed  50  the correct Name?"}, confirmed)
         Assert.Equal({" 1     Zed -  70", " 2     Mary Lou -  60", " 3     Amy -  45"},
                      main.ListBox1.Items.Cast(Of String)())
         main.Close()
@@ -89,16 +81,12 @@ Public Class PlayerListTests
     Sub DeleteANameByAlphabeticalNumberRemovesOnlyThatPlayer()
         Dim main = StartWithThreePlayers()
         ' Alphabetically Amy, Mary Lou, Zed: number 2 is Mary Lou.
-        Dim confirmed = ""
+        Dim confirmed As New List(Of String)
         WhenAskedForText("2")
-        WhenShown("MessageBoxForm",
-            Sub(box)
-                confirmed = box.Text
-                box.DialogResult = DialogResult.Yes
-            End Sub)
+        WhenAsked(DialogResult.Yes, confirmed)
         main.MenuItemDelete.PerformClick()
 
-        Assert.Equal("Is Mary Lou the correct Name?", confirmed)
+        Assert.Equal({"Is Mary Lou the correct Name?"}, confirmed)
         Assert.Equal({" 1     Amy -  45", " 2     Zed -  50"}, main.ListBox1.Items.Cast(Of String)())
         Assert.Equal(" 2", main.LabelPlayerQuantity.Text)
         Assert.Equal(2, main.s1)

@@ -16,7 +16,7 @@ Public Class RemainingPlayersTests
     ''' <summary>Clicks Button - 2, then the team at its place in the list, and answers Yes.</summary>
     Private Shared Sub RemoveTeam(players As RemainingPlayers, place As Integer)
         players.ButtonRemoveTeams.PerformClick()
-        WhenShown("MessageBoxForm", Sub(f) f.DialogResult = DialogResult.Yes)
+        WhenAsked(DialogResult.Yes)
         ' A header line and a blank line come before team 1.
         players.ListBox1.SelectedIndex = place + 1
     End Sub

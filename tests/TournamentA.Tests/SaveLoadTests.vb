@@ -10,19 +10,16 @@ Public Class SaveLoadTests
         main.MenuItemAddNewComment.PerformClick()
         Dim lastSave = main.LabelLastSave.Text
 
-        WhenShown("MessageBoxForm", Sub(f) f.DialogResult = DialogResult.Yes)
+        WhenAsked(DialogResult.Yes)
         WhenShown("DialogForm", Sub(dialog) DirectCast(dialog.CancelButton, Button).PerformClick())
         main.MenuItemSave.PerformClick()
 
         Assert.Equal("Unsaved", main.UnsavedData)
         Assert.Equal(lastSave, main.LabelLastSave.Text)
-        Dim asked = ""
-        WhenShown("MessageBoxForm", Sub(f)
-                                        asked = f.Text
-                                        f.DialogResult = DialogResult.Yes
-                                    End Sub)
+        Dim asked As New List(Of String)
+        WhenAsked(DialogResult.Yes, asked)
         main.MenuItemExitProgram.PerformClick()
-        Assert.Equal("Do you still want to exit?", asked)
+        Assert.Equal({"Do you still want to exit?"}, asked)
     End Sub
 
     <Fact>
@@ -54,7 +51,7 @@ Public Class SaveLoadTests
         main.LabelMatch1_Click(main, EventArgs.Empty)
         WhenAskedForText("Bring your own darts")
         main.MenuItemAddNewComment.PerformClick()
-        WhenShown("MessageBoxForm", Sub(f) f.DialogResult = DialogResult.Yes)
+        WhenAsked(DialogResult.Yes)
         WhenAskedForFile(main.SaveFileDialog1, saved)
         main.MenuItemSave.PerformClick()
         main.Close()
@@ -62,7 +59,7 @@ Public Class SaveLoadTests
         Dim loaded As New Form1()
         loaded.Show()
         Application.DoEvents()
-        WhenShown("MessageBoxForm", Sub(f) f.DialogResult = DialogResult.Yes)
+        WhenAsked(DialogResult.Yes)
         WhenAskedForFile(loaded.OpenFileDialog1, saved)
         loaded.MenuItemLoadExisting.PerformClick()
 

@@ -31,22 +31,13 @@ Public Class SettingsTests
         Assert.Equal("Single Elimination", main.LabelEliminationStyle.Text)
 
         ' The fee starts at $5.00; Yes, then 7.50. Asked again, the caption shows the new fee.
-        Dim firstCaption = "", secondCaption = ""
-        WhenShown("MessageBoxForm",
-            Sub(f)
-                firstCaption = f.Text
-                f.DialogResult = DialogResult.Yes
-            End Sub)
+        Dim captions As New List(Of String)
+        WhenAsked(DialogResult.Yes, captions)
         WhenAskedForText("7.50")
         main.MenuItemEntryFee.PerformClick()
-        WhenShown("MessageBoxForm",
-            Sub(f)
-                secondCaption = f.Text
-                f.DialogResult = DialogResult.No
-            End Sub)
+        WhenAsked(DialogResult.No, captions)
         main.MenuItemEntryFee.PerformClick()
-        Assert.Equal("Current Entry Fee $5.00", firstCaption)
-        Assert.Equal("Current Entry Fee $7.50", secondCaption)
+        Assert.Equal({"Current Entry Fee $5.00", "Current Entry Fee $7.50"}, captions)
 
         ' Six boards, then 0 is refused: Free Boards lists the six and does not ask for a count.
         WhenAskedForText("6")
@@ -78,7 +69,7 @@ Public Class SettingsTests
         Dim picked = MessageShown(main.MenuItemPickMystery)
         Dim viewed = MessageShown(main.MenuItemViewMystery)
         ' Picking again asks first; No keeps the pick.
-        WhenShown("MessageBoxForm", Sub(f) f.DialogResult = DialogResult.No)
+        WhenAsked(DialogResult.No)
         main.MenuItemPickMystery.PerformClick()
         Dim viewedAfterNo = MessageShown(main.MenuItemViewMystery)
 

@@ -10,19 +10,14 @@ Public Class TeamListTests
         main.s1 = 128
         main.EnterAverages = "Yes"
         WhenAskedForText("1")
-        WhenShown("MessageBoxForm", Sub(f) f.DialogResult = DialogResult.Yes)
-        WhenShown("MessageBoxForm", Sub(f) f.DialogResult = DialogResult.No)
+        WhenAsked(DialogResult.Yes)
+        WhenAsked(DialogResult.No)
         main.MenuDeleteTeam.PerformClick()
 
         Assert.Equal(63, main.TeamQty)
         Assert.Equal("1     Team 2", teams(1))
         Assert.Equal("63    Team 64", teams(63))
         main.Close()
-    End Sub
-
-    ''' <summary>Answers a MessageBox with Yes or No.</summary>
-    Private Shared Sub WhenAsked(answer As DialogResult)
-        WhenShown("MessageBoxForm", Sub(f) f.DialogResult = answer)
     End Sub
 
     ''' <summary>Types one 2/Man team, each player with an average, and answers "another team?".</summary>
