@@ -20,6 +20,9 @@ Public Module Harness
         Next
         Diagnostics.Process.Start("ln", "-s C: " & Path.Combine(dir, "c:")).WaitForExit()
         Environment.CurrentDirectory = dir
+        ' Mono's file dialog falls back to the Desktop folder when the last folder it used is gone,
+        ' and stops on a MessageBox of its own when that folder is missing too.
+        Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.Desktop))
         Answers.Clear()
         AnsweredForms.Clear()
         Return darts
