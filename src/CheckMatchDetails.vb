@@ -394,15 +394,18 @@ Print:
         PrintDialog1.Document = objPrintDocument
         If PrintDialog1.ShowDialog = DialogResult.OK Then
             ' The reader stays open while Print raises PrintPage for each page and is closed only
-            ' after Print returns.
+            ' after Print returns or fails.
             objStreamToPrint = New System.IO.StreamReader(strFileName)
             ' A new PrintDocument is made on each call, so the handler is attached once per
             ' document.
             AddHandler objPrintDocument.PrintPage, AddressOf objPrintDocument_PrintPage
             objPrintDocument.PrinterSettings = PrintDialog1.PrinterSettings
-            objPrintDocument.Print()
-            objStreamToPrint.Close()
-            objStreamToPrint = Nothing
+            Try
+                objPrintDocument.Print()
+            Finally
+                objStreamToPrint.Close()
+                objStreamToPrint = Nothing
+            End Try
         End If
     End Sub
 
