@@ -344,6 +344,12 @@ Partial Public Class Form1
 		' Fewer than two entrants cannot be seeded; leaving here skips the save and redraw.
 		If TeamQty < 2 Then Exit Sub
 		If TeamQty = 2 Then
+			For t = 1 To 253
+				aStr(t) = ""
+			Next 
+			For t = 1 To 126
+				Board(t) = "*"
+			Next 
 			If maString = "Singles" Then
 				' Singles
 				For t = 1 To 2
@@ -358,8 +364,8 @@ Partial Public Class Form1
 				Next 
 			End If
 		Else
-			' Wipe slots and boards from any earlier seeding before placing entrants. The
-			' two-entrant branch above does not do this.
+			' Wipe slots and boards from any earlier seeding before placing entrants, as the
+			' two-entrant branch above also does.
 			For t = 1 To 253
 				aStr(t) = ""
 			Next 
