@@ -572,12 +572,11 @@ Partial Public Class Form1
             TeamNumber(2) = TeamFollowing(92)
             TeamNumber(3) = TeamFollowing(CellNumber)
             '-----------------------------------------------  'Logic for the Losing Side
+            ' Outside 33 to 64 entrants, the TextBox7/TextBox8 test decides: an empty box gives
+            ' 205, otherwise 187, except that 24 to 31 entrants with an empty box take 187.
             If TeamQty >= 24 And TeamQty <= 31 And (TextBox7.Text = "" Or TextBox8.Text = "") Then  '  We have a Team Name that needs to go to the end of the tournament
                 LosingSideCellNumber = 187    '  Feed to Match 19
-            End If
-            ' Outside 33 to 64 entrants, the TextBox7/TextBox8 test decides: an empty box gives
-            ' 205, otherwise 187.
-            If TeamQty >= 33 And TeamQty <= 44 Then
+            ElseIf TeamQty >= 33 And TeamQty <= 44 Then
                 LosingSideCellNumber = 194  '  Feed to Match 13
             Else
                 If TeamQty >= 45 And TeamQty <= 64 Then
