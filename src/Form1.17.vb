@@ -316,10 +316,13 @@ Partial Public Class Form1
             AddHandler objPrintDocument.PrintPage, AddressOf objPrintDocument_PrintPage
             objPrintDocument.PrinterSettings = PrintDialog1.PrinterSettings
             'Output the file
-            objPrintDocument.Print()
-            'Close the file
-            objStreamToPrint.Close()
-            objStreamToPrint = Nothing
+            Try
+                objPrintDocument.Print()
+            Finally
+                'Close the file
+                objStreamToPrint.Close()
+                objStreamToPrint = Nothing
+            End Try
         End If
         ' dStr is cleared whether the dialog was confirmed or cancelled.
         dStr = ""
@@ -371,7 +374,7 @@ Partial Public Class Form1
             End If
         End While
         'Check for more pages to be printed
-        If strCurrLine <> Nothing Then
+        If objStreamToPrint.Peek() >= 0 Then
             e.HasMorePages = True
         Else
             e.HasMorePages = False
