@@ -119,8 +119,8 @@ Partial Public Class Form1
             Exit Sub
         Else
             Dim p1 As String
-            'The value of TotalIncrease is put in "p1" then displayed with the InputBox
-            p1 = TotalIncrease
+            'Zero is put in "p1" then displayed with the InputBox
+            p1 = "0"
             Dim Prompt2 As String = "Enter the amount to be added to or (-)subtracted from the current $" + String.Format("{0:n2}", TotalIncrease) + " additional amount"
             Dim Title2 As String = "Add to or Subtract from the Pot"
 
@@ -217,6 +217,7 @@ Partial Public Class Form1
                     'then produce a message box
                     If t < 64 Then
                         If t >= 1 And t <= 15 Then
+                            View1()
                             Dim Response6 = MessageBox.Show("Check to see that the Match on Board " + Board(t) + " has actually started" + vbLf + _
                                 "then Click YES here or put a Check in the Details Box." + vbLf + vbLf + _
                                 "Winning Side of Tournament" + vbLf + _
@@ -375,11 +376,13 @@ L2:
                 TeamQty = TeamQty + 1
             End If
             s1 = s1 + 1
-            ' There is a hard cap of 256 names. The increment is undone before leaving, so s1
-            ' stays at the last stored player.
+            ' There is a hard cap of 256 names. The half-built team is undone before leaving, so s1
+            ' stays at the last player of a complete team.
             If s1 > 256 Then
                 MessageBox.Show("You've already entered the maximum of 256 names into this Tournament")
-                s1 = s1 - 1
+                s1 = s1 - count
+                TeamQty = TeamQty - 1
+                FileClose(3)
                 Exit Sub
             End If
             If count = 1 Then
