@@ -22,12 +22,13 @@ getStarted:
 
     s1 = s1 + 1
     so(s1) = 0
-    ' s1 is checked after it is stepped up, so it is stepped back to stay at 256 when the entry
-    ' is refused.
+    ' s1 is checked after it is stepped up, so when the entry is refused the whole unfinished
+    ' team, including the slot just reserved, is taken back.
     If s1 > 256 Then
       MessageBox.Show("You've already entered the maximum of 256 names into this Tournament")
-      s1 = s1 - 1
-      Exit Sub
+      s1 = s1 - count
+      TeamQty = TeamQty - 1
+      GoTo StartAgain
     End If
 
     Dim Message As String
