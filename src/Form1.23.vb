@@ -308,6 +308,15 @@ Partial Public Class Form1
             Exit Sub
             '*******************************************************************************
         End If
+        If t6String(1) <> "*" Then
+            If MessageBox.Show("These teams have already been picked" & Chr(10) & _
+            "Do you want to Re-Pick the teams?" & Chr(10) & _
+            "This will Re-Start the Tournament.", "Do you want to Re-Start the Tournament?", _
+            MessageBoxButtons.YesNo, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button2) = vbYes Then
+            Else
+                Exit Sub
+            End If
+        End If
         luString = "1" ' must be a draw
         SortHiLo()
         '*************************************************************************************
@@ -318,15 +327,6 @@ Partial Public Class Form1
         z = s1
         ' Exact because the divisibility check above has passed.
         TeamQty = CInt(s1 / 3)
-        If t6String(1) <> "*" Then
-            If MessageBox.Show("These teams have already been picked" & Chr(10) & _
-            "Do you want to Re-Pick the teams?" & Chr(10) & _
-            "This will Re-Start the Tournament.", "Do you want to Re-Start the Tournament?", _
-            MessageBoxButtons.YesNo, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button2) = vbYes Then
-            Else
-                Exit Sub
-            End If
-        End If
         If MessageBox.Show("Will this be a Double Elimination Tournament?", _
          "Is this a Double Elimination Tournament?", MessageBoxButtons.YesNo, _
          MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.No Then
@@ -455,6 +455,10 @@ NextPlayer:
             If s1 > 192 Then
                 MessageBox.Show("You've already entered the maximum of 192 names into this 3/Man Tournament")
                 s1 = s1 - 1
+                If count = 1 Then
+                    TeamQty = TeamQty - 1
+                End If
+                FileClose(3)
                 Exit Sub
             End If
             '*******************************************************************************
