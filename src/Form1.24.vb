@@ -295,6 +295,8 @@ Partial Public Class Form1
             For t = 1 To cm Step 1
                 ListBoxComments.Items.Add(cmString(t))
             Next t
+            UnsavedData = "Unsaved"
+            SetNextSaveTime()
             ' Puts clicks back into change mode once the delete is done.
             NumberInList = "ChangeComment"
         End If
@@ -336,6 +338,8 @@ Partial Public Class Form1
             For t = 1 To cm Step 1
                 ListBoxComments.Items.Add(cmString(t))
             Next t
+            UnsavedData = "Unsaved"
+            SetNextSaveTime()
             NumberInList = "ChangeComment"
         End If
     End Sub
