@@ -30,14 +30,6 @@ Partial Public Class Form1
             MessageBox.Show("You have exceeded the maximim of 64 Teams allowed.")
             Exit Sub
         End If
-        luString = "1"
-        SortHiLo()
-        ma = 4
-        maString = "4/Man Luck of the Draw"
-        LabelTeamStyle.Text = Str(TeamQty) & _
-                              "   " & maString & " Teams"
-        z = s1
-        TeamQty = CInt(s1 / 4)
         ' A "*" in the first team slot marks that no teams have been picked yet.
         If t6String(1) <> "*" Then
             Dim retString As DialogResult = MessageBox.Show("These teams have already been picked" & vbLf & "Do you want to Re-Pick the teams?" & vbLf & "This will Re-Start the Tournament.", _
@@ -48,6 +40,14 @@ Partial Public Class Form1
                 Exit Sub
             End If
         End If
+        luString = "1"
+        SortHiLo()
+        ma = 4
+        maString = "4/Man Luck of the Draw"
+        LabelTeamStyle.Text = Str(TeamQty) & _
+                              "   " & maString & " Teams"
+        z = s1
+        TeamQty = CInt(s1 / 4)
         Dim retVal As DialogResult = MessageBox.Show("Will this be a Double Elimination Tournament?", _
             "Is this a Double Elimination Tournament?", MessageBoxButtons.YesNo, _
                 MessageBoxIcon.Question, _
