@@ -22,44 +22,47 @@ Partial Public Class LosingView
             Exit Sub
         End Try
 
-        ' Only the open is inside the Try. A short or reordered file makes these Input calls fail
+        ' A short or reordered file makes these Input calls fail
         ' or put values into the wrong fields.
-        Input(1, TournamentName)
-        Input(1, TournamentDate)
-        Input(1, TeamQty)
+        Try
+            Input(1, TournamentName)
+            Input(1, TournamentDate)
+            Input(1, TeamQty)
 
-        ' TeamQty comes from the file and sets how many names are read. Zero reads none, and it
-        ' must not exceed the upper bound of t6String.
-        For t = 1 To TeamQty : Input(1, t6String(t)) : Next
-        ' Slots 128 to 253 are 126 bracket cells. The first 32 are first-round pairs: 128 to 143
-        ' belong to View 1 and 144 to 159 to View 2.
-        For t = 128 To 253 : Input(1, aStr(t)) : Next
-        ' Board, TopWins and BottomWins are read for 1 to 126. The timing arrays below are read
-        ' only for 64 to 126, which is 63 entries, the range the click handlers use as
-        ' BoardNumber.
-        For t = 1 To 126 : Input(1, Board(t)) : Next
-        For t = 64 To 126 : Input(1, StartTime(t)) : Next
-        For t = 64 To 126 : Input(1, EndTime(t)) : Next
-        For t = 64 To 126 : Input(1, Started(t)) : Next
-        For t = 64 To 126 : Input(1, StartCheck(t)) : Next
-        For t = 1 To 126 : Input(1, TopWins(t)) : Next
-        For t = 1 To 126 : Input(1, BottomWins(t)) : Next
-        ' TeamFollowing is indexed the same way as aStr, 128 to 253, so a cell's name and its
-        ' following value share one index.
-        For t = 128 To 253 : Input(1, TeamFollowing(t)) : Next
+            ' TeamQty comes from the file and sets how many names are read. Zero reads none, and it
+            ' must not exceed the upper bound of t6String.
+            For t = 1 To TeamQty : Input(1, t6String(t)) : Next
+            ' Slots 128 to 253 are 126 bracket cells. The first 32 are first-round pairs: 128 to 143
+            ' belong to View 1 and 144 to 159 to View 2.
+            For t = 128 To 253 : Input(1, aStr(t)) : Next
+            ' Board, TopWins and BottomWins are read for 1 to 126. The timing arrays below are read
+            ' only for 64 to 126, which is 63 entries, the range the click handlers use as
+            ' BoardNumber.
+            For t = 1 To 126 : Input(1, Board(t)) : Next
+            For t = 64 To 126 : Input(1, StartTime(t)) : Next
+            For t = 64 To 126 : Input(1, EndTime(t)) : Next
+            For t = 64 To 126 : Input(1, Started(t)) : Next
+            For t = 64 To 126 : Input(1, StartCheck(t)) : Next
+            For t = 1 To 126 : Input(1, TopWins(t)) : Next
+            For t = 1 To 126 : Input(1, BottomWins(t)) : Next
+            ' TeamFollowing is indexed the same way as aStr, 128 to 253, so a cell's name and its
+            ' following value share one index.
+            For t = 128 To 253 : Input(1, TeamFollowing(t)) : Next
 
 
-        Input(1, UnsavedData)
-        Input(1, QtyOfBds)
-        Input(1, GameFormat)
-        Input(1, MatchFormat)
-        Input(1, OneMatch)
-        Input(1, LosingSideView)
-        Input(1, PayDownTo)
-        Input(1, ShowPayout)
+            Input(1, UnsavedData)
+            Input(1, QtyOfBds)
+            Input(1, GameFormat)
+            Input(1, MatchFormat)
+            Input(1, OneMatch)
+            Input(1, LosingSideView)
+            Input(1, PayDownTo)
+            Input(1, ShowPayout)
 
-        ' Closing here frees file number 1 before anything else can open it.
-        FileClose(1)
+        Finally
+            ' Closing here frees file number 1 before anything else can open it.
+            FileClose(1)
+        End Try
 
         WinLoseSide = "Losing Side"
 
