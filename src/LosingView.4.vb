@@ -471,7 +471,7 @@ Partial Public Class LosingView
             TeamNumber(2) = TeamFollowing(251)
 			TeamNumber(3) = TeamFollowing(CellNumber)
 			CheckMatchDetails()
-			View1()
+			View2()
 		End If
 	End Sub
 	
