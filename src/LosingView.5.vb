@@ -401,6 +401,8 @@ Partial Public Class LosingView
         LabelTime43.Text = StartTime(119)
         LabelTime44.Text = StartTime(121)
         LabelTime45.Text = StartTime(123)
+        LabelTime46.Text = StartTime(124)
+        LabelTime47.Text = StartTime(125)
         'This section lists the end time for the game the winner moves to
         LabelFinish16.Text = EndTime(72)
         LabelFinish17.Text = EndTime(73)
@@ -432,6 +434,8 @@ Partial Public Class LosingView
         LabelFinish43.Text = EndTime(119)
         LabelFinish44.Text = EndTime(121)
         LabelFinish45.Text = EndTime(123)
+        LabelFinish46.Text = EndTime(124)
+        LabelFinish47.Text = EndTime(125)
         'This section gives the game numbers for every game
         LabelGame16.Text = "72"
         ' Each number must match the same row's Board, StartTime and EndTime index. For example,
@@ -465,6 +469,8 @@ Partial Public Class LosingView
         LabelGame43.Text = "119"
         LabelGame44.Text = "121"
         LabelGame45.Text = "123"
+        LabelGame46.Text = "124"
+        LabelGame47.Text = "125"
     End Sub
 
 End Class
