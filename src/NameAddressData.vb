@@ -238,6 +238,7 @@ Public Class NameAddressData
     ''' </summary>
     Sub ViewMainListName1()
         Dim strTemp, strTemp2 As String
+        Dim NewRecord As Integer
 
         '
         'These are for ViewMainListName1 Subroutine
@@ -255,7 +256,7 @@ BackToHere:
             Exit Sub
         Else
             ' The typed text must be a whole number for CType to convert it.
-            re = CType(MyValue, Integer)
+            NewRecord = CType(MyValue, Integer)
         End If
         LabelNameCount.Text = NameCount & " Names in the Main List"
         '
@@ -270,6 +271,7 @@ BackToHere:
         'Finally, the check to see if the Record # is within bounds
         '
 2600:
+        re = NewRecord
         If re >= 1 And re <= NameCount Then GoTo EntriesOK
 
         MessageBox.Show("Sorry," & Chr(10) & "You have entered a number too low or too high", "Whoops!")
@@ -584,7 +586,7 @@ TryAgain:
             Exit Sub
         End If
         re = CType(MyValue, Integer)
-        GoTo TryAgain
+        GoTo LengthLessThan18
 ProceedWithFix:
         '
         'Check for empty variables
@@ -841,9 +843,8 @@ ExitHere:
             Exit Sub
         End If
         ' Mc is tested before M, so Mc names get their own bucket (LL(14), list "mc") instead of
-        ' joining M. Any name that reaches this test needs at least two characters for
-        ' Substring(0, 2).
-        If Name2.Substring(0, 2) = "Mc" Then
+        ' joining M. StartsWith lets a one-letter name pass this test.
+        If Name2.StartsWith("Mc", StringComparison.Ordinal) Then
             LL(14) = LL(14) + 1
             ReDim Preserve mc(LL(14))
             mc(LL(14)) = re
@@ -2051,6 +2052,7 @@ AddBlankLine:
             FileOpen(4, "c:\darts\NameData-2.dat", OpenMode.Random, , , 221)
         Catch ex As IO.IOException
             MessageBox.Show(ex.Message)
+            FileClose(3)
             Exit Sub
         End Try
 
