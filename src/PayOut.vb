@@ -33,13 +33,16 @@ Public Class PayOut
         End Try
         ' The fields must be read in this order: EntryFee, s1, TotalIncrease, TeamQty, PayDownTo,
         ' CalculateWinnings. ButtonReset_Click reads them in the same order.
-        Input(1, EntryFee)
-        Input(1, s1)
-        Input(1, TotalIncrease)
-        Input(1, TeamQty)
-        Input(1, PayDownTo)
-        Input(1, CalculateWinnings)
-        FileClose(1)
+        Try
+            Input(1, EntryFee)
+            Input(1, s1)
+            Input(1, TotalIncrease)
+            Input(1, TeamQty)
+            Input(1, PayDownTo)
+            Input(1, CalculateWinnings)
+        Finally
+            FileClose(1)
+        End Try
 
         ' This test is on "ADO", but the payout methods test on "Local". A value that is neither
         ' one shows the Local text here yet gets the ADO split for 17 to 64 teams.
@@ -50,8 +53,8 @@ Public Class PayOut
             LabelExplanation3.Text = "If there are 33 - 64 teams entered we pay the" & vbLf & "Top 16 teams."
             PayDownTo = "NineSixteen"
             LabelExplanation4.Text = "If there are 65 - 128 teams entered we pay the" & vbLf & "Top 32 teams."
-            ' Only the last PayDownTo assignment in each branch survives. It stays in force when
-            ' LargeTournamentPayout65_128 runs, because that method never sets PayDownTo.
+            ' Only the last PayDownTo assignment in each branch survives. It stays in force only
+            ' when more than 128 teams leave LargeTournamentPayout65_128 without setting PayDownTo.
             PayDownTo = "SeventeenThirtyTwo"
         Else
 10:         LabelExplanation1.Text = "If there are 16 or fewer teams entered we pay the" & vbLf & "Top 4 teams."
@@ -251,6 +254,7 @@ Public Class PayOut
             MessageBox.Show("You have entered more than 128 teams.  Please re-enter the teams")
         Else
             If CalculateWinnings = "Local" Then
+                PayDownTo = "SeventeenThirtyTwo"
                 ' 30 + 15 + 7.5 × 2 + 3.75 × 4 + 1.747 × 8 + 0.689 × 16 = 100%. The 9th to 16th
                 ' and 17th to 32nd shares make up 13.976% and 11.024%.
                 FirstPlace = TotalPayout * 0.3
@@ -288,6 +292,7 @@ Public Class PayOut
                 LabelTotal6.Text = "Total"
                 LabelColumnTotal.Text = ((FirstPlace + SecondPlace + (ThirdPlace * 2) + (FourthPlace * 4) + (FifthPlace * 8) + (SixthPlace * 16)).ToString("n"))
             Else
+                PayDownTo = "NineSixteen"
                 ' Non-Local fields of this size use the same five-row split as a Local field of 33
                 ' to 64 teams.
                 FirstPlace = TotalPayout * 0.36
@@ -339,13 +344,16 @@ Public Class PayOut
             Exit Sub
         End Try
 
-        Input(1, EntryFee)
-        Input(1, s1)
-        Input(1, TotalIncrease)
-        Input(1, TeamQty)
-        Input(1, PayDownTo)
-        Input(1, CalculateWinnings)
-        FileClose(1)
+        Try
+            Input(1, EntryFee)
+            Input(1, s1)
+            Input(1, TotalIncrease)
+            Input(1, TeamQty)
+            Input(1, PayDownTo)
+            Input(1, CalculateWinnings)
+        Finally
+            FileClose(1)
+        End Try
 
         ' The yellow boxes and the style text are set only in PayOut_Load, so a changed
         ' CalculateWinnings in the file does not update them here.
