@@ -87,23 +87,26 @@ Partial Public Class RemainingPlayers
             MessageBox.Show(ex.Message)
             Exit Sub
         End Try
-        Input(1, TournamentName)
-        Input(1, TournamentDate)
-        Input(1, s1)
-        Input(1, ma)
-        Input(1, TeamQty)
-        If TeamQty > 0 Then
-            For t = 1 To TeamQty
-                Input(1, t6String(t))
+        Try
+            Input(1, TournamentName)
+            Input(1, TournamentDate)
+            Input(1, s1)
+            Input(1, ma)
+            Input(1, TeamQty)
+            If TeamQty > 0 Then
+                For t = 1 To TeamQty
+                    Input(1, t6String(t))
+                Next t
+            End If
+            Input(1, TournamentSet)
+            Input(1, tr)
+            For t = 1 To tr
+                Input(1, rmnString(t))
             Next t
-        End If
-        Input(1, TournamentSet)
-        Input(1, tr)
-        For t = 1 To tr
-            Input(1, rmnString(t))
-        Next t
-        Input(1, TeamQtyRemaining)
-        FileClose(1)
+            Input(1, TeamQtyRemaining)
+        Finally
+            FileClose(1)
+        End Try
         LabelRemainingTeamQty.Text = "If you're viewing the 1st Tournament there should be" & Str(TeamQtyRemaining) & " teams remaining in the 1st Tournament. If you're viewing the 2nd Tournament then disregard this message."
         ' A list set up earlier is shown at once, without pressing Button 1 again.
         If TournamentSet = "yes" Then
@@ -188,8 +191,8 @@ Partial Public Class RemainingPlayers
 
     Private Sub ButtonRemoveTeams_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonRemoveTeams.Click
         'this is where teams are deleted when they are eliminated in the tournament
-        NumberInList = "RemoveTeam"
         WhatsLeft()
+        NumberInList = "RemoveTeam"
     End Sub
 
     ''' <summary>
@@ -605,6 +608,9 @@ StartBubble:
             ' One less than the list index, because WhatsLeft puts a header and a blank line
             ' first: clicking index 2 picks team 1.
             bb = ListBox1.SelectedIndex - 1
+            If bb < 1 Or bb > tr Then
+                Exit Sub
+            End If
             ' Cleared before the removal, so a later selection change, including one from the list
             ' being refilled, removes nothing more.
             NumberInList = ""
