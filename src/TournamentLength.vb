@@ -124,9 +124,8 @@ Public Class TournamentLength
             ' Non-numeric text gives Val = 0 and is rejected here. GoTo Line1 jumps to Loop to ask
             ' again.
             If Val(o1) <= 0 Then MessageBox.Show("You've entered Less than 1 Team.") : GoTo Line1
-            TeamQty = Val(o1)
             ' 64 is the largest count the round brackets in FigureEstimatedTime cover.
-            If TeamQty <= 64 Then Exit Do
+            If CInt(Val(o1)) <= 64 Then TeamQty = Val(o1) : Exit Do
             MessageBox.Show("You've entered more than the Maximum of 64 Teams.")
 Line1:  Loop
         LabelTeams.Text = Str(TeamQty) & " Teams"
@@ -143,9 +142,8 @@ Line1:  Loop
             o2 = InputBox(o4, o3, count, 150, 170)
             If o2 = "" Then Exit Sub
             ' Non-numeric input gives 0 and is rejected below.
-            count = Val(o2)
-            If count < 1 Then MessageBox.Show("You've entered less than 1.") : GoTo Line2
-            If count <= 3 Then Exit Do
+            If CInt(Val(o2)) < 1 Then MessageBox.Show("You've entered less than 1.") : GoTo Line2
+            If CInt(Val(o2)) <= 3 Then count = Val(o2) : Exit Do
             MessageBox.Show("You've entered more than 3.")
 Line2:  Loop
         ' These strings must match the ones EstimatedTime compares against exactly.
@@ -313,7 +311,7 @@ Line2:  Loop
             OneMatch = time801 + timeCricket + time801
             FigureEstimatedTime()
         ElseIf String.Compare(NameTest1, "801/Cricket to 12/Choice", True) = 0 And MatchFormat = "Best 2 out of 3" Then
-            OneMatch = time801 + timeCricketTo12 + time801
+            OneMatch = time801 + timeCricketTo12 + timeCricketTo12
             FigureEstimatedTime()
         Else : LabelEstimated.Text = "Estimated time to play" & Chr(10) & "this " & MatchFormat & Chr(10) & GameFormat & Chr(10) & "Tournament is"
             LabelEstimatedTime.Text = "Unknown"
