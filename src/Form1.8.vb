@@ -399,6 +399,12 @@ Partial Public Class Form1
         ' A bracket needs at least two entries.
         If TeamQty < 2 Then Exit Sub
         If TeamQty = 2 Then
+            For t = 1 To 253
+                aStr(t) = ""
+            Next t
+            For t = 1 To 126
+                Board(t) = "*"
+            Next t
             If maString = "Singles" Then
                 For t = 1 To 2
                     aStr(t) = PlayerName(t)
