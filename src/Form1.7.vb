@@ -597,11 +597,6 @@ Label:
                 MessageBox.Show("You have exceeded the maximim of 64 Teams allowed.")
                 Exit Sub
             End If
-            luString = "1" : SortHiLo() : ma = 2 : maString = "2/Man Luck of the Draw"
-            LabelTeamStyle.Text = Str(TeamQty) & "   " & maString & " Teams"
-            ' z is the size of the pool still to be drawn; s1 is known to be even here, so TeamQty
-            ' is exact.
-            z = s1 : TeamQty = s1 / 2
             If t6String(1) <> "*" Then
                 Dim Answer8 As Integer
                 Answer8 = MessageBox.Show("These teams have already been picked" & vbLf & _
@@ -617,6 +612,11 @@ Label:
                         Exit Sub
                 End Select
             End If
+            luString = "1" : SortHiLo() : ma = 2 : maString = "2/Man Luck of the Draw"
+            LabelTeamStyle.Text = Str(TeamQty) & "   " & maString & " Teams"
+            ' z is the size of the pool still to be drawn; s1 is known to be even here, so TeamQty
+            ' is exact.
+            z = s1 : TeamQty = s1 / 2
             Dim Answer7 As Integer
             Answer7 = MessageBox.Show("Will this be a Double Elimination Tournament?", _
                                       "Is this a Double Elimination Tournament?", MessageBoxButtons.YesNo, _
