@@ -196,6 +196,7 @@ Partial Public Class Form1
                 If s1 > 256 Then
                     MessageBox.Show("You've already entered the maximum of 256 names into this Tournament")
                     s1 = s1 - 1
+                    FileClose(3)
                     Exit Do
                 End If
                 Dim message, title, defaultValue As String, myvalue As Object
