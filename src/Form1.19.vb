@@ -99,14 +99,17 @@ Partial Public Class Form1
 
 
         'Read from file.
-        Input(1, TournamentSet)
-        Input(1, tr)
-        For t = 1 To tr
-            ' rmnString needs at least tr + 1 slots, because entries start at 1.
-            Input(1, rmnString(t))
-        Next t
-        'Close file
-        FileClose(MyCheckFile)
+        Try
+            Input(1, TournamentSet)
+            Input(1, tr)
+            For t = 1 To tr
+                ' rmnString needs at least tr + 1 slots, because entries start at 1.
+                Input(1, rmnString(t))
+            Next t
+        Finally
+            'Close file
+            FileClose(MyCheckFile)
+        End Try
 
     End Sub
 

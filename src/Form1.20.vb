@@ -580,70 +580,73 @@ StartOver:
     ' The read starts at TeamQty, not at the name and date written first. The file present after
     ' the dialog closes must begin with it, and the reads must match its lines in order, field
     ' for field.
-    Input(1, TeamQty)
+    Try
+      Input(1, TeamQty)
 
-    '-------------------------
+      '-------------------------
 
-    For t = 1 To TeamQty
-      Input(1, t6String(t))
+      For t = 1 To TeamQty
+        Input(1, t6String(t))
 
-    Next
-    '-------------------------
+      Next
+      '-------------------------
 
-    For t = 128 To 253
-      Input(1, aStr(t))
-    Next
-    '-------------------------
+      For t = 128 To 253
+        Input(1, aStr(t))
+      Next
+      '-------------------------
 
-    For t = 64 To 126
-      Input(1, Board(t))
-    Next
-    '-------------------------
+      For t = 64 To 126
+        Input(1, Board(t))
+      Next
+      '-------------------------
 
-    For t = 64 To 126
-      Input(1, StartTime(t))
-    Next
-    '-------------------------
+      For t = 64 To 126
+        Input(1, StartTime(t))
+      Next
+      '-------------------------
 
-    For t = 64 To 126
-      Input(1, EndTime(t))
-    Next
-    '-------------------------
+      For t = 64 To 126
+        Input(1, EndTime(t))
+      Next
+      '-------------------------
 
-    For t = 64 To 126
-      Input(1, Started(t))
-    Next
-    '-------------------------
+      For t = 64 To 126
+        Input(1, Started(t))
+      Next
+      '-------------------------
 
-    For t = 64 To 126
-      Input(1, StartCheck(t))
-    Next
-    '-------------------------
+      For t = 64 To 126
+        Input(1, StartCheck(t))
+      Next
+      '-------------------------
 
-    For t = 64 To 126
-      Input(1, TopWins(t))
-    Next
-    '-------------------------
+      For t = 64 To 126
+        Input(1, TopWins(t))
+      Next
+      '-------------------------
 
-    For t = 64 To 126
-      Input(1, BottomWins(t))
-    Next
-    '-------------------------
+      For t = 64 To 126
+        Input(1, BottomWins(t))
+      Next
+      '-------------------------
 
-    For t = 128 To 253
-      Input(1, TeamFollowing(t))
-    Next
-    '-------------------------
+      For t = 128 To 253
+        Input(1, TeamFollowing(t))
+      Next
+      '-------------------------
 
-    Input(1, UnsavedData)
+      Input(1, UnsavedData)
 
-    Input(1, QtyOfBds)
-    Input(1, LosingSideView)
-    Input(1, ShowPayout)
+      Input(1, QtyOfBds)
+      Input(1, LosingSideView)
+      Input(1, ShowPayout)
 
-    Dim e2(0) As Integer
-    e2(0) = 1
-    FileClose(e2)
+    Finally
+      Dim e2(0) As Integer
+      e2(0) = 1
+      FileClose(e2)
+    End Try
 
     ' After a failed reopen the method exits before this point, leaving the state as it was
     ' before the dialog and the view not redrawn.
