@@ -13,7 +13,7 @@ Public Class SeedFilesTests
     End Sub
 
     <Fact>
-    Sub FixedSeedingPlacesFiveTeamsFromTheSeedFileWithByesInRoundTwo()
+    Sub FixedSeedingPlacesFiveTeamsFromTheSeedFileWithByesInRoundTwoAndASecondSeedingOfTwoClearsThem()
         Dim main = StartForm1()
         main.TeamQty = 5
         main.maString = "2/Man Manual Build"
@@ -31,6 +31,14 @@ Public Class SeedFilesTests
         Assert.Equal("Fixed Seeding", main.SeedingStyle)
         Assert.Equal({"Team # 4", "Team # 5", "Team # 2", "Team # 3", "Team # 1"},
                      {main.TextBox7.Text, main.TextBox8.Text, main.TextBox17.Text, main.TextBox18.Text, main.TextBox19.Text})
+
+        ' Seeding again for two entrants leaves nothing of the five-team bracket.
+        main.TeamQty = 2
+        WhenAsked(DialogResult.Yes) ' already seeded
+        AnswerInTurn("Form", "Form", "Form", "Form", "MessageBoxForm", "MessageBoxForm")
+        CallMethod(main, "MenuItemRandomSeed_Click", Nothing, EventArgs.Empty)
+        Assert.Equal({"Team # 1", "Team # 2"}, {aStr(1), aStr(2)})
+        Assert.Equal(2, Enumerable.Range(1, 96).Count(Function(c) aStr(c) <> ""))
         main.Close()
     End Sub
 
