@@ -106,7 +106,7 @@ Public Class TeamListTests
     End Function
 
     <Fact>
-    Sub Pick2ManLuckOfTheDrawPutsEveryPlayerInOneTeamWithTheMeanAverage()
+    Sub Pick2ManLuckOfTheDrawPutsEveryPlayerInOneTeamWithTheMeanAverageAndKeepsThemWhenARePickIsDeclined()
         Dim main = StartWithSixPlayers()
         WhenAsked(DialogResult.Yes) ' Double Elimination?
         WhenAsked(DialogResult.Yes) ' Sort the teams?
@@ -127,6 +127,12 @@ Public Class TeamListTests
         Assert.Equal(Players.OrderBy(Function(n) n), drawn.OrderBy(Function(n) n))
         Assert.Equal(" 3   2/Man Luck of the Draw Teams", main.LabelTeamStyle.Text)
         Assert.Equal("Double Elimination", main.LabelEliminationStyle.Text)
+
+        ' Declining to re-pick them as 3/Man teams keeps the 2/Man teams.
+        WhenAsked(DialogResult.No)
+        main.MenuItemPick3ManLuck.PerformClick()
+        Assert.Equal(3, main.TeamQty)
+        Assert.Equal(" 3   2/Man Luck of the Draw Teams", main.LabelTeamStyle.Text)
         main.Close()
     End Sub
 
