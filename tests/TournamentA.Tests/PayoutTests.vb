@@ -42,13 +42,17 @@ Public Class PayoutTests
         main.EntryFee = 10
         main.s1 = 38
         main.TeamQty = 19
-        ' Add to Pot adds what is entered to what is there: 30, then -10, leaves 20.
+        ' Add to Pot adds what is entered to what is there: 30, then -10, then OK on the box as it
+        ' opens, leaves 20.
         WhenAsked(DialogResult.Yes)
         WhenAskedForText("30")
         main.MenuItemAddToPot.PerformClick()
         Dim potCaption As New List(Of String)
         WhenAsked(DialogResult.Yes, potCaption)
         WhenAskedForText("-10")
+        main.MenuItemAddToPot.PerformClick()
+        WhenAsked(DialogResult.Yes)
+        WhenShown("Form", Sub(f) DirectCast(f.AcceptButton, Button).PerformClick())
         main.MenuItemAddToPot.PerformClick()
         Assert.Equal({"Do you want to change the $30.00"}, potCaption)
 
