@@ -1,7 +1,7 @@
 ''' <summary>The Comments menu and the comments list box beside the bracket.</summary>
 Public Class CommentsTests
     <Fact>
-    Sub BuildingTeamsKeepsTheShownCommentsAndAnEmptyInsertChangesNothing()
+    Sub BuildingTeamsKeepsTheShownCommentsAnEmptyInsertChangesNothingAndADeleteIsUnsaved()
         Dim main = StartForm1()
         WhenAskedForText("Boards 1-3 reserved")
         main.MenuItemAddNewComment.PerformClick()
@@ -25,6 +25,15 @@ Public Class CommentsTests
         Assert.Equal(3, main.cm)
         Assert.Equal(comments, DirectCast(GetField(main, "cmString"), String()).Skip(1).Take(3))
         Assert.Equal(comments, main.ListBoxComments.Items.Cast(Of String)())
+
+        ' Deleting a comment from saved data leaves the data unsaved.
+        main.UnsavedData = "*"
+        WhenAsked(DialogResult.OK)
+        main.MenuItemDeleteComment.PerformClick()
+        WhenAsked(DialogResult.Yes)
+        main.ListBoxComments.SelectedIndex = 2
+        Assert.Equal({"Comments", "Boards 1-3 reserved"}, main.ListBoxComments.Items.Cast(Of String)())
+        Assert.Equal("Unsaved", main.UnsavedData)
         main.Close()
     End Sub
 End Class
