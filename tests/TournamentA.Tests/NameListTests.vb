@@ -1,6 +1,6 @@
 Public Class NameListTests
     <Fact>
-    Sub ANameAddedAndSavedIsFoundBySearchAndWrittenToItsLettersTextFile()
+    Sub ANameAddedAndSavedIsFoundBySearchAndWrittenToItsLettersTextFileAndChangesAreSavedToTheNameOnView()
         Dim main = StartForm1()
         Dim count = "", found = ""
         WhenShown("NameAddressData",
@@ -45,6 +45,32 @@ Public Class NameListTests
                      File.ReadAllLines(Path.Combine("C:", "darts", "Names b.txt")))
         Assert.Equal("", File.ReadAllText(Path.Combine("C:", "darts", "Names a.txt")))
         Assert.Equal(1, main.NameCount)
+
+        ' Changes to the name on view, saved on the way to another record, go to the name on view.
+        Dim saving As New List(Of String)
+        Dim shown = ""
+        WhenShown("NameAddressData",
+            Sub(f)
+                Dim list = DirectCast(f, NameAddressData)
+                WhenAsked(DialogResult.OK)
+                list.MenuAddAName.PerformClick()
+                list.TextBoxFirstName.Text = "Cy"
+                list.TextBoxLastName.Text = "Dunn"
+                WhenAsked(DialogResult.Yes)
+                WhenAsked(DialogResult.OK)
+                list.MenuSaveName.PerformClick()
+                list.TextBoxCity.Text = "Albany"
+                WhenAskedForText("1")
+                WhenAsked(DialogResult.Yes) ' save the changes first
+                WhenAsked(DialogResult.Yes, saving)
+                WhenAsked(DialogResult.OK)
+                list.ButtonViewName.PerformClick()
+                shown = list.LabelFullName.Text & "|" & list.TextBoxCity.Text
+                list.ButtonExit.PerformClick()
+            End Sub)
+        main.MenuMainNameList.PerformClick()
+        Assert.Equal({"Is 2 the correct Record #?"}, saving)
+        Assert.Equal("Ann Baker|Troy", shown)
         main.Close()
     End Sub
 End Class
