@@ -343,13 +343,14 @@ Partial Public Class Form1
 		
 		' Fewer than two entrants cannot be seeded; leaving here skips the save and redraw.
 		If TeamQty < 2 Then Exit Sub
+		' Wipe slots and boards from any earlier seeding before placing entrants.
+		For t = 1 To 253
+			aStr(t) = ""
+		Next 
+		For t = 1 To 126
+			Board(t) = "*"
+		Next 
 		If TeamQty = 2 Then
-			For t = 1 To 253
-				aStr(t) = ""
-			Next 
-			For t = 1 To 126
-				Board(t) = "*"
-			Next 
 			If maString = "Singles" Then
 				' Singles
 				For t = 1 To 2
@@ -364,14 +365,6 @@ Partial Public Class Form1
 				Next 
 			End If
 		Else
-			' Wipe slots and boards from any earlier seeding before placing entrants, as the
-			' two-entrant branch above also does.
-			For t = 1 To 253
-				aStr(t) = ""
-			Next 
-			For t = 1 To 126
-				Board(t) = "*"
-			Next 
 			OpenSeedFile()
 			' These reads only move file 1 past its first TeamQty entries; the shuffle below
 			' overwrites every seString value they load.

@@ -398,13 +398,14 @@ Partial Public Class Form1
         ChangeEntryFee()
         ' A bracket needs at least two entries.
         If TeamQty < 2 Then Exit Sub
+        ' Clears all bracket slots and marks every board free before the entrants are placed.
+        For t = 1 To 253
+            aStr(t) = ""
+        Next t
+        For t = 1 To 126
+            Board(t) = "*"
+        Next t
         If TeamQty = 2 Then
-            For t = 1 To 253
-                aStr(t) = ""
-            Next t
-            For t = 1 To 126
-                Board(t) = "*"
-            Next t
             If maString = "Singles" Then
                 For t = 1 To 2
                     aStr(t) = PlayerName(t)
@@ -416,13 +417,6 @@ Partial Public Class Form1
                 Next t
             End If
         Else
-            ' Clears all bracket slots and marks every board free before the seed file is applied.
-            For t = 1 To 253
-                aStr(t) = ""
-            Next t
-            For t = 1 To 126
-                Board(t) = "*"
-            Next t
             ' File number 1 holds TeamQty seed numbers followed by TeamQty bracket positions, read
             ' in that order.
             OpenSeedFile()
