@@ -708,7 +708,11 @@ DblElim:
         ' x is the slot holding the winners' side champion for this draw size, and y is the
         ' losers' side champion, at 2 * x - 2 but for 5 and 7 teams (208) and 9 teams (245). For
         ' example, up to 16 teams gives x = 121 and y = 240, and up to 64 gives x = 127 and y = 252.
-        If TeamQty <= 4 Then
+        ' A count of 0 prints the full four pages, so it takes the slots of 64.
+        If TeamQty = 0 Then
+            x = 127
+            y = 252
+        ElseIf TeamQty <= 4 Then
             x = 97
             y = 192
         ElseIf TeamQty <= 8 Then

@@ -85,7 +85,7 @@ Public Class PrintTests
     End Function
 
     <Fact>
-    Sub WinningSideOf64PrintsFourPagesThePlayoffAndTheGrandFinal()
+    Sub WinningSideOf64OrOf0PrintsFourPagesThePlayoffAndTheGrandFinal()
         Dim page = PrintBracket(64, "MenuItemPrintWinningSide_Click")
         Assert.Equal(Name19(1).PadRight(55) & "Spring Open   4/12/2025", page(0))
         Assert.Equal(Dashes.PadRight(26) & Name19(65), page(1).Substring(0, 45))
@@ -94,8 +94,13 @@ Public Class PrintTests
         Assert.Contains(Dashes.PadRight(72) & ")".PadRight(6) & Name19(120) & " )", page)
         Assert.Contains(New String(" "c, 14) & Name19(122) & " )" & New String(" "c, 25) & ")", page)
         Assert.Contains(New String(" "c, 14) & Name19(124) & " )", page)
-        Dim losers = Array.FindIndex(page, Function(line) line.EndsWith("From LOSERS Playoff"))
-        Assert.Matches("^ {14}Player Number \d{5} \)$", page(losers - 2))
+        ' A count of 0 prints the same four pages, so its grand final is between 127 and 252 too.
+        For Each printed In {page, PrintBracket(0, "MenuItemPrintWinningSide_Click")}
+            Dim final = Array.IndexOf(printed, "      GRAND PLAYOFF ROUND BETWEEN WINNING SIDE AND LOSING SIDE")
+            Dim losers = Array.FindIndex(printed, Function(line) line.EndsWith("From LOSERS Playoff"))
+            Assert.Equal(New String(" "c, 14) & Name19(127), printed(final + 2))
+            Assert.Equal(New String(" "c, 14) & Name19(252) & " )", printed(losers - 2))
+        Next
     End Sub
 
     <Fact>
