@@ -22,6 +22,7 @@ Public Class NameAddressData
     ''' Used only by BuildModifiedNamesAddressesFile.
     ''' </summary>
     Dim NamesAddressesMore As NamesAddressesMoreStructure
+    Dim NamesAddressesOld As NamesAddressesOldStructure
     Public Name1 As String
     Public Name2 As String
     Public Adrs As String
@@ -2058,19 +2059,19 @@ AddBlankLine:
 
         For count = 1 To NameCount
             re = count
-            FileGet(3, NamesAddresses, re)
+            FileGet(3, NamesAddressesOld, re)
             '
             ' Move the Current Variable to a List Variable
             '
-            Name1 = RTrim(NamesAddresses.FirstName)
-            Name2 = RTrim(NamesAddresses.LastName)
-            Adrs = RTrim(NamesAddresses.Address)
-            City = RTrim(NamesAddresses.City)
-            State = RTrim(NamesAddresses.State)
-            Zip = RTrim(NamesAddresses.ZipCode)
-            Ph = RTrim(NamesAddresses.Phone)
-            Email = RTrim(NamesAddresses.Email)
-            Avg = RTrim(NamesAddresses.Average)
+            Name1 = RTrim(NamesAddressesOld.FirstName)
+            Name2 = RTrim(NamesAddressesOld.LastName)
+            Adrs = RTrim(NamesAddressesOld.Address)
+            City = RTrim(NamesAddressesOld.City)
+            State = RTrim(NamesAddressesOld.State)
+            Zip = RTrim(NamesAddressesOld.ZipCode)
+            Ph = RTrim(NamesAddressesOld.Phone)
+            Email = RTrim(NamesAddressesOld.Email)
+            Avg = RTrim(NamesAddressesOld.Average)
             '
             'Move Data
             '
@@ -2586,6 +2587,22 @@ AddBlankLine:
         re = rn
 
     End Sub
+
+    ''' <summary>
+    ''' The older 162-character record of NameData.dat, without AddressContinued, WorkPhone and
+    ''' CellPhone. BuildModifiedNamesAddressesFile reads it.
+    ''' </summary>
+    Public Structure NamesAddressesOldStructure
+        <VBFixedString(15)> Public FirstName As String
+        <VBFixedString(25)> Public LastName As String
+        <VBFixedString(27)> Public Address As String
+        <VBFixedString(20)> Public City As String
+        <VBFixedString(2)> Public State As String
+        <VBFixedString(10)> Public ZipCode As String
+        <VBFixedString(26)> Public Phone As String
+        <VBFixedString(30)> Public Email As String
+        <VBFixedString(7)> Public Average As String
+    End Structure
 
     ''' <summary>
     ''' Same fields and widths as NamesAddressesStructure, 221 characters in all. It is written to

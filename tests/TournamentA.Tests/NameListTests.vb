@@ -71,6 +71,18 @@ Public Class NameListTests
         main.MenuMainNameList.PerformClick()
         Assert.Equal({"Is 2 the correct Record #?"}, saving)
         Assert.Equal("Ann Baker|Troy", shown)
+
+        ' The conversion copies the older 162-character records into the 221-character layout.
+        File.WriteAllText(Path.Combine("C:", "darts", "NameData.dat"), "Ed".PadRight(15) & "Fox".PadRight(25) & "3 Elm Rd".PadRight(27) &
+                          "Rome".PadRight(20) & "NY" & "13440".PadRight(10) & "555-9876".PadRight(26) & "ed@fox.net".PadRight(30) & "61".PadRight(7))
+        Using list As New NameAddressData
+            list.NameCount = 1
+            WhenAsked(DialogResult.OK) ' "I'm finished"
+            list.BuildModifiedNamesAddressesFile()
+        End Using
+        Assert.Equal("Ed".PadRight(15) & "Fox".PadRight(25) & "3 Elm Rd".PadRight(27) & "*".PadRight(27) & "Rome".PadRight(20) & "NY" &
+                     "13440".PadRight(10) & "555-9876".PadRight(26) & "*".PadRight(16) & "*".PadRight(16) & "ed@fox.net".PadRight(30) & "61".PadRight(7),
+                     File.ReadAllText(Path.Combine("C:", "darts", "NameData-2.dat")))
         main.Close()
     End Sub
 End Class
